@@ -1,0 +1,72 @@
+Public Class Frm_Dtva
+    Private currentImageIndex As Integer = 0
+    ''' <summary>
+    ''' Must match the number of entries in images; both the wrap-around and the label depend on it.
+    ''' </summary>
+    Private totalImages As Integer = 5
+
+    ' Array to store images
+    Private images() As Image = {My.Resources.dtva1, My.Resources.dtva2, My.Resources.dtva3, My.Resources.dtva4, My.Resources.dtva5}
+
+    Private Sub Frm_Dtva_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Show the first image when the form loads
+        ShowCurrentImage()
+    End Sub
+
+    Private Sub ShowCurrentImage()
+        ' Display the current image
+        PictureBox1.Image = images(currentImageIndex)
+        UpdateIndicator()
+    End Sub
+
+    Private Sub UpdateIndicator()
+        ' Update the indicator label
+        lblIndicator.Text = $"{currentImageIndex + 1} de {totalImages}"
+    End Sub
+
+    Public Sub NextImage()
+        ' Increment the image index
+        currentImageIndex = (currentImageIndex + 1) Mod totalImages
+
+        ' Show the next image
+        ShowCurrentImage()
+    End Sub
+
+    Public Sub PreviousImage()
+        ' Decrement the image index
+        currentImageIndex = (currentImageIndex - 1 + totalImages) Mod totalImages
+
+        ' Show the previous image
+        ShowCurrentImage()
+    End Sub
+
+    Private Sub Frm_Dtva_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Right
+                ' Next image on right arrow key press
+                NextImage()
+            Case Keys.Left
+                ' Previous image on left arrow key press
+                PreviousImage()
+        End Select
+    End Sub
+
+    Private Sub Link_JEDUCE_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        ' Direccion web de la dtva
+        System.Diagnostics.Process.Start("https://drive.google.com/drive/folders/YOUR_FOLDER_ID")
+
+    End Sub
+
+    Private Sub btnAnterior_Click(sender As Object, e As EventArgs) Handles btnAnterior.Click
+        PreviousImage()
+    End Sub
+
+    Private Sub btnSiguiente_Click(sender As Object, e As EventArgs) Handles btnSiguiente.Click
+        NextImage()
+    End Sub
+
+    Private Sub Frm_Dtva_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Me.Dispose()
+    End Sub
+
+End Class
