@@ -62,10 +62,10 @@ Public Class Frm_Estudiar
             Case "1"
                 Text = "Estudiando Banco Altazo               Desarrollador: Mario Torres Vega    900-000-000"
                 FILTRO_Tpreg = " AND [Id_Tpreg] = 1"
-                Lb_Pr_Ingles.Text = CANT_PREG_BCO_ALTAZO_INGLES.ToString("N0")
-                Lb_Pr_RRGG.Text = CANT_PREG_BCO_ALTAZO_RRGG.ToString("N0")
-                Lb_Pr_Esp.Text = CANT_PREG_BCO_ALTAZO_ESP.ToString("N0")
-                Lb_Total_Principal.Text = (CANT_PREG_BCO_ALTAZO_INGLES + CANT_PREG_BCO_ALTAZO_RRGG + CANT_PREG_BCO_ALTAZO_ESP).ToString("N0")
+                Lb_Pr_Ingles.Text = CANT_PREG_BCO_JEDUCE_INGLES.ToString("N0")
+                Lb_Pr_RRGG.Text = CANT_PREG_BCO_JEDUCE_RRGG.ToString("N0")
+                Lb_Pr_Esp.Text = CANT_PREG_BCO_JEDUCE_ESP.ToString("N0")
+                Lb_Total_Principal.Text = (CANT_PREG_BCO_JEDUCE_INGLES + CANT_PREG_BCO_JEDUCE_RRGG + CANT_PREG_BCO_JEDUCE_ESP).ToString("N0")
 
             Case "2"
                 Text = "Estudiando Ref Bibliográfica               Desarrollador: Mario Torres Vega    900-000-000"
@@ -78,10 +78,10 @@ Public Class Frm_Estudiar
             Case "3"
                 Text = "Estudiando Todo               Desarrollador: Mario Torres Vega    900-000-000"
                 FILTRO_Tpreg = ""
-                Lb_Pr_Ingles.Text = (CANT_PREG_BCO_ALTAZO_INGLES + CANT_PREG_BCO_BIBLIO_INGLES).ToString("N0")
-                Lb_Pr_RRGG.Text = (CANT_PREG_BCO_ALTAZO_RRGG + CANT_PREG_BCO_BIBLIO_RRGG).ToString("N0")
-                Lb_Pr_Esp.Text = (CANT_PREG_BCO_ALTAZO_ESP + CANT_PREG_BCO_BIBLIO_ESP).ToString("N0")
-                Lb_Total_Principal.Text = (CANT_PREG_BCO_ALTAZO_INGLES + CANT_PREG_BCO_BIBLIO_INGLES + CANT_PREG_BCO_ALTAZO_RRGG + CANT_PREG_BCO_BIBLIO_RRGG + CANT_PREG_BCO_ALTAZO_ESP + CANT_PREG_BCO_BIBLIO_ESP).ToString("N0")
+                Lb_Pr_Ingles.Text = (CANT_PREG_BCO_JEDUCE_INGLES + CANT_PREG_BCO_BIBLIO_INGLES).ToString("N0")
+                Lb_Pr_RRGG.Text = (CANT_PREG_BCO_JEDUCE_RRGG + CANT_PREG_BCO_BIBLIO_RRGG).ToString("N0")
+                Lb_Pr_Esp.Text = (CANT_PREG_BCO_JEDUCE_ESP + CANT_PREG_BCO_BIBLIO_ESP).ToString("N0")
+                Lb_Total_Principal.Text = (CANT_PREG_BCO_JEDUCE_INGLES + CANT_PREG_BCO_BIBLIO_INGLES + CANT_PREG_BCO_JEDUCE_RRGG + CANT_PREG_BCO_BIBLIO_RRGG + CANT_PREG_BCO_JEDUCE_ESP + CANT_PREG_BCO_BIBLIO_ESP).ToString("N0")
         End Select
 
         WebBrowser1.IsWebBrowserContextMenuEnabled = False

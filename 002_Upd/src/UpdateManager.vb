@@ -139,7 +139,7 @@ Public Class UpdateManager
     Public Async Function CheckConnectionAsync(token As CancellationToken) As Task(Of Boolean)
         Try
             ' Cria um CancellationTokenSource para gerenciar o cancelamento
-            Using cancellationTokenSource = CancellationTokenSource.CreateLinkedTokenSource(token)
+            Using cancellationTokenSource = Global.System.Threading.CancellationTokenSource.CreateLinkedTokenSource(token)
                 ' Definindo o tempo limite para a solicitação
                 cancellationTokenSource.CancelAfter(TimeSpan.FromSeconds(10)) ' Tempo limite de 10 segundos
                 ' Tentamos nos comunicar com o servidor assincronamente
