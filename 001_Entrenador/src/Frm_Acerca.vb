@@ -6,6 +6,6 @@ Public Class Frm_Acerca
     End Sub
 
     Private Sub Btn_Cerrar_Click(sender As Object, e As EventArgs) Handles Btn_Cerrar.Click
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 End Class

@@ -99,12 +99,12 @@ Public Class Frm_Descarga
                 End Select
             Catch ex As Exception
                 MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'MANJEO DE ERRORES
-                Me.Dispose()
+                CerrarDialogo(Me)
             End Try
 
         Else 'si no tiene internet 
             MessageBox.Show("Verique su conexion de Internet", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'MANJEO DE ERRORES
-            Me.Dispose()
+            CerrarDialogo(Me)
         End If
 
     End Sub
@@ -124,7 +124,7 @@ Public Class Frm_Descarga
         If Lb_percentage.Text = "100%" Then
 
             UPDATE_DB = True
-            Me.Dispose()
+            CerrarDialogo(Me)
 
         End If
     End Sub
@@ -149,6 +149,6 @@ Public Class Frm_Descarga
     End Sub
 
     Private Sub Frm_Descarga_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 End Class

@@ -51,7 +51,7 @@ Public Class Frm_Dtva
         End Select
     End Sub
 
-    Private Sub Link_JEDUCE_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub Link_JEDUCE_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Link_JEDUCE.LinkClicked
         ' Direccion web de la dtva
         System.Diagnostics.Process.Start("https://drive.google.com/drive/folders/YOUR_FOLDER_ID")
 
@@ -66,7 +66,7 @@ Public Class Frm_Dtva
     End Sub
 
     Private Sub Frm_Dtva_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 
 End Class

@@ -223,7 +223,7 @@ Public Class Frm_Editor_Preguntas
     Private Sub Btn_Cancelar_Click(sender As Object, e As EventArgs) Handles Btn_Cancelar.Click
         ' With ControlBox off, this button and Actualizar are the only ways out, and nothing is
         ' saved here.
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 
     Private Sub Btn_OchoEspacios_Click(sender As Object, e As EventArgs) Handles Btn_OchoEspacios.Click

@@ -226,7 +226,7 @@ Public Class Frm_Editor_Reg
     End Sub
 
     Private Sub Frm_Editor_Reglamento_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 
     Private Sub Btn_StrFileImagen_Click(sender As Object, e As EventArgs) Handles Btn_StrFileImagen.Click

@@ -44,7 +44,7 @@ Public Class Frm_Herramientas
         result = MessageBox.Show("¿Desea Instalar el parche Ahora?", "Instalar parche", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If result = DialogResult.Yes Then
-            Me.Dispose()
+            CerrarDialogo(Me)
             Process.Start(CARPETA_PARCHE)
             Application.Exit()
         End If
@@ -54,7 +54,7 @@ Public Class Frm_Herramientas
     Private Sub Frm_Adm_Herramientas_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         'Libera el formulario
-        Me.Dispose()
+        CerrarDialogo(Me)
 
     End Sub
 
@@ -86,7 +86,7 @@ Public Class Frm_Herramientas
         ZipFile.ExtractToDirectory(ZIP_IMAGEN, CARPETA_IMAGEN)
         Me.Cursor = Cursors.Default
 
-        Me.Dispose()
+        CerrarDialogo(Me)
 
     End Sub
 

@@ -7,18 +7,18 @@ Public Class Frm_Simular4_Confirmacion
 
     Private Sub Btn_EnviarTodo_y_Terminar_Click(sender As Object, e As EventArgs) Handles Btn_EnviarTodo_y_Terminar.Click
         TERMINAR_EXAMEN = True
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 
     Private Sub Pic_Close_Click(sender As Object, e As EventArgs) Handles Pic_Close.Click
         ' ControlBox is off, so this image is the only close control; closing counts as
         ' cancelling.
         TERMINAR_EXAMEN = False
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 
     Private Sub Btn_Cancelar_Click(sender As Object, e As EventArgs) Handles Btn_Cancelar.Click
         TERMINAR_EXAMEN = False
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 End Class

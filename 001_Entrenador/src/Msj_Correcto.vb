@@ -53,7 +53,7 @@ Public Class Msj_Correcto
     Private Sub Btn_RC_Cerrar_Click(sender As Object, e As EventArgs) Handles Btn_RC_Cerrar.Click
         ' The choice is kept after disposal because NIVELPREG lives in the module, not on the
         ' form.
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 
     Private Sub Pic_NoGuardado_Click(sender As Object, e As EventArgs) Handles Pic_NoGuardado.Click

@@ -7,6 +7,6 @@ Public Class Win0_Error
     End Sub
 
     Private Sub Btn_Aceptar_Click(sender As Object, e As EventArgs) Handles Btn_Aceptar.Click
-        Me.Dispose()
+        CerrarDialogo(Me)
     End Sub
 End Class

@@ -102,6 +102,16 @@ Module modConnection
         Return CodFormatoReglamento
     End Function
 
+    ''' <summary>
+    ''' Closes a form shown with ShowDialog and disposes it once its modal loop has ended. Under
+    ''' Mono a modal form disposed inside its own loop leaves a quit message behind, which ends
+    ''' the next dialog at once.
+    ''' </summary>
+    Public Sub CerrarDialogo(f As Form)
+        f.Close()
+        f.BeginInvoke(New MethodInvoker(AddressOf f.Dispose))
+    End Sub
+
     Public Sub OpenFolderReporte()
         Dim Open As New OpenFileDialog
         Select Case ModVarGen.MODO_EDITOR

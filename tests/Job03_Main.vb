@@ -1,0 +1,45 @@
+''' <summary>Job 3: the main menu's figures and its About and Dtva windows.</summary>
+Public Class Job03_Main
+    <Fact>
+    Public Sub Main_MuestraDatos_AcercaYDtva()
+        EnHilo(AddressOf Main)
+    End Sub
+
+    Private Sub Main()
+        TIPO_EXAM = "Asc" : GRADO = "Técnico Primero" : ARMA = "Infantería" : APELLIDOS_NOMBRES = "PRUEBA Juan"
+        FECHA_ACTU_RRGG = New Date(2026, 11, 20).ToString() : FECHA_ACTU_INGLES = "" : FECHA_ACTU_TECNICA_ESPECIALIDAD = ""
+        FECHA_EXAMEN = ""
+        CANT_PREG_BCO_JEDUCE_ESP = 1234 : CANT_PREG_BCO_BIBLIO_INGLES = 7
+        Dim main As New F2_Main()
+        main.Show()
+        Assert.Equal("Ascenso 2026", main.Lbl_TipoExamYear.Text)
+        Assert.Equal("Técnico Primero", main.Lb_Grado.Text)
+        Assert.Equal("Infantería", main.Lb_ArmaEsp.Text)
+        Assert.Equal("PRUEBA Juan", main.LblUsername.Text)
+        Assert.Equal(New Date(2026, 11, 20).ToShortDateString(), main.Lb_Actu_RRGG.Text)
+        Assert.Equal(1234.ToString("N0"), main.Lb_BcoJeduceEsp.Text)
+        Assert.Equal("7", main.Lb_Total_Ingles.Text)
+
+        Dim acerca As String = Nothing
+        Al(Function(f) TypeOf f Is Frm_Acerca, Sub(f)
+                                                   acerca = CType(f, Frm_Acerca).Lb_Desarrollador.Text
+                                                   CType(f, Frm_Acerca).Btn_Cerrar.PerformClick()
+                                               End Sub)
+        main.Btn_Acerca.PerformClick()
+        Assert.Equal(DESARROLLADOR, acerca)
+
+        Dim indicador As New List(Of String)
+        Al(Function(f) TypeOf f Is Frm_Dtva, Sub(f)
+                                                 Dim d = CType(f, Frm_Dtva)
+                                                 indicador.Add(d.lblIndicator.Text)
+                                                 d.btnAnterior.PerformClick()
+                                                 indicador.Add(d.lblIndicator.Text)
+                                                 d.btnSiguiente.PerformClick()
+                                                 indicador.Add(d.lblIndicator.Text)
+                                                 d.Close()
+                                             End Sub)
+        main.Btn_Dtva.PerformClick()
+        Assert.Equal({"1 de 5", "5 de 5", "1 de 5"}, indicador)
+        main.Dispose()
+    End Sub
+End Class
