@@ -28,7 +28,7 @@ Module Ui
         h.SetApartmentState(Threading.ApartmentState.STA)
         h.IsBackground = True
         h.Start()
-        If Not h.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("la prueba quedó esperando una ventana")
+        If Not h.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("la prueba quedó esperando una ventana")
         If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
     End Sub
 
@@ -55,6 +55,18 @@ Module Ui
                       textos?.Add(TextoDe(f))
                       Pulsar(f, boton)
                   End Sub)
+    End Function
+
+    ''' <summary>Calls one of a form's private handlers, as its control would.</summary>
+    Public Function Llamar(obj As Object, metodo As String, ParamArray args() As Object) As Object
+        Return obj.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(obj, args)
+    End Function
+
+    ''' <summary>An open connection of the program's own OleDb stand-in.</summary>
+    Public Function Conexion(archivo As String) As Object
+        Dim con = Activator.CreateInstance(GetType(F1_Acceso).Assembly.GetType("System.Data.OleDb.OleDbConnection"), CONSTRING & archivo & JETOLE)
+        con.Open()
+        Return con
     End Function
 
     Public Function TextoDe(f As Form) As String
@@ -119,6 +131,11 @@ Module Ui
     ''' <summary>Sets what F0_Splash would have read and F1_Acceso's paths, with two small banks.</summary>
     Public Function Preparar(Optional grado As String = "T1") As String
         Dim dir = Carpeta()
+        Environment.CurrentDirectory = dir
+        FILE_UPDATE = dir & "\Upd.exe" : FILE_MANUAL = dir & "\Manual de Usuario del Entrenador.pdf"
+        For Each f In {"Upd.exe", "Manual de Usuario del Entrenador.pdf", "Imagen_Inf.zip"}
+            File.WriteAllText(Path.Combine(dir, f), "")
+        Next
         TIPO_EXAM = "Asc" : DBGRADO = grado : DBARMA = "1" : APELLIDOS_NOMBRES = "PRUEBA PRUEBA Juan" : PwdKey = ""
         CARPETA_REPORTE = dir & "\Reporte" : CARPETA_BANCO = dir & "\Banco" : CARPETA_IMAGEN = dir & "\Imagen"
         Dim acr = If(grado = "T1", "TCO1", grado)
