@@ -28,17 +28,17 @@ Module Ui
         h.SetApartmentState(Threading.ApartmentState.STA)
         h.IsBackground = True
         h.Start()
-        If Not h.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("la prueba quedó esperando una ventana")
+        If Not h.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("la prueba quedó esperando una ventana: " & String.Join(" | ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & ": " & TextoDe(f))))
         If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
     End Sub
 
     ''' <summary>Runs accion once on the first open form that cumple accepts, from a timer.</summary>
-    Public Function Al(cumple As Func(Of Form, Boolean), accion As Action(Of Form)) As Timer
+    Public Function Al(cumple As Func(Of Form, Boolean), accion As Action(Of Form), Optional siempre As Boolean = False) As Timer
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    If f.Visible AndAlso cumple(f) Then
-                                       t.Stop()
+                                       If Not siempre Then t.Stop()
                                        accion(f)
                                        Return
                                    End If
@@ -49,12 +49,12 @@ Module Ui
     End Function
 
     ''' <summary>Answers the next message box with the button whose text is boton; gives its text.</summary>
-    Public Function Mensaje(boton As String, Optional textos As List(Of String) = Nothing) As Timer
+    Public Function Mensaje(boton As String, Optional textos As List(Of String) = Nothing, Optional siempre As Boolean = False) As Timer
         Return Al(Function(f) f.GetType().Name = "MessageBoxForm",
                   Sub(f)
                       textos?.Add(TextoDe(f))
                       Pulsar(f, boton)
-                  End Sub)
+                  End Sub, siempre)
     End Function
 
     ''' <summary>Calls one of a form's private handlers, as its control would.</summary>
@@ -152,7 +152,8 @@ Module Ui
             "INSERT INTO RE_001 VALUES (1,'P1',1,'I','1','1','Texto del párrafo uno',''),(2,'P2',0,'I','1','2','Oculto',''),(3,'P3',1,'II','2','1','Texto del párrafo tres','')")
         Sql(es, File.ReadAllText(Path.Combine(Raiz, "001_Entrenador", "Banco", "Banco_ES.sql")),
             "INSERT INTO ""0_Actualizado_Bco"" VALUES (1, '2026-11-22 00:00:00')",
-            "INSERT INTO ""1_Asig_ESPECIALIDAD"" VALUES (1,'Manual 1')")
+            "INSERT INTO ""1_Asig_ESPECIALIDAD"" VALUES (1,'Manual 1')",
+            "INSERT INTO ME_001 VALUES (1,'P1',1,'I','1','1','Manual párrafo uno',''),(2,'P2',1,'I','1','2','Manual párrafo dos','')")
         For Each b In {"INGLÉS", "RRGG"}
             Preguntas(ir, b)
         Next
@@ -165,7 +166,7 @@ Module Ui
         Dim filas As New List(Of String)
         For n = 1 To 4
             Dim resp = Chr(64 + n)
-            filas.Add($"({n},{If(n = 4, 2, 1)},1,'Pregunta {asig} {n}','Alt A{n}','Alt B{n}','Alt C{n}','Alt D{n}','Alt E{n}','{resp}','P{n}','',0,'RE-001','Reglamento uno','{If(n = 3, "II", "I")}','1','{n}','',{n})")
+            filas.Add($"({n},{If(n = 4, 2, 1)},1,'Pregunta {asig} {n}','Alt A{n}','Alt B{n}','Alt C{n}','Alt D{n}','Alt E{n}','{resp}','P{n}','',0,'{If(asig = "ESPECIALIDAD", "ME", "RE")}-001','Reglamento uno','{If(n = 3, "II", "I")}','1','{n}','',{n})")
         Next
         Sql(archivo, $"INSERT INTO ""Bco_{asig}"" VALUES " & String.Join(",", filas))
     End Sub

@@ -27,7 +27,7 @@ Public Class Frm_Editor_Preguntas
 
         'Cargar pregunta
         Select Case ASIGNATURA_eligida
-            Case "Bco_TECNICA", "Bco_ESPECIALIDAD"
+            Case "TÉCNICA", "ESPECIALIDAD"
                 CargarPreguntas(LISTA_IDS_PREGUNTAS(NUMAct), Data_conx)
             Case Else
                 CargarPreguntas(LISTA_IDS_PREGUNTAS(NUMAct), Data_conIRx)
@@ -51,7 +51,7 @@ Public Class Frm_Editor_Preguntas
             ' A table name cannot be a parameter, so it comes from ASIGNATURA_eligida and only the
             ' Id is bound.
             Using Rs_Pregunta As OleDbCommand = New OleDbCommand _
-                ($"SELECT * FROM [{ASIGNATURA_eligida}] WHERE Id = ?", conBD)
+                ($"SELECT * FROM [Bco_{ASIGNATURA_eligida}] WHERE Id = ?", conBD)
                 ' A non-numeric id makes CInt throw, and the Catch below reports it.
                 Rs_Pregunta.Parameters.AddWithValue("@Id", CInt(idPreg))
 
@@ -144,7 +144,7 @@ Public Class Frm_Editor_Preguntas
     Private Sub BtnE_Grabar_Click(sender As Object, e As EventArgs) Handles BtnE_Grabar.Click
         Select Case ASIGNATURA_eligida
             ' This must pick the same database as the Load handler.
-            Case "Bco_TECNICA", "Bco_ESPECIALIDAD"
+            Case "TÉCNICA", "ESPECIALIDAD"
                 ActualizaPregunta(Data_conx)
             Case Else
                 ActualizaPregunta(Data_conIRx)
@@ -161,7 +161,7 @@ Public Class Frm_Editor_Preguntas
         Try
             If Not conBD.State = ConnectionState.Open Then conBD.Open()
 
-            Dim sqlCadena As String = "UPDATE " & ASIGNATURA_eligida &
+            Dim sqlCadena As String = "UPDATE [Bco_" & ASIGNATURA_eligida & "]" &
                 " SET Id_Tpreg = ?" &
                 ", Id_Libro = ?" &
                 ", Pregunta = ?" &

@@ -1178,6 +1178,7 @@ Public Class Frm_Estudiar
                 Case "INGLÉS", "RRGG"
                     DATOS_BD_ACTUAL = DATOS_BD_IR
             End Select
+            TABLA_REF = GetFormatCodigoReglamento(COD_REGLIBRO)
 
             Frm_Editor_Reg.ShowDialog()
             Data_conIR.Open()

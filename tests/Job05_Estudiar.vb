@@ -1,0 +1,102 @@
+''' <summary>Jobs 5, 6, 8 and 9: study, developed bibliography and the two editors.</summary>
+Public Class Job05_Estudiar
+    Private Function Estudiar(asig As String, Optional usuario As String = "candidato") As Frm_Estudiar
+        Preparar()
+        TPREG_elegida = "1" : USERNAME = usuario
+        Dim est = Entrenador.My.MyProject.Forms.Frm_Estudiar
+        est.Show()
+        est.Cmbo_Asignatura.SelectedItem = asig
+        Return est
+    End Function
+
+    Private Sub Tema(est As Frm_Estudiar, indice As Integer)
+        est.Cmbo_Tema.SelectedIndex = indice
+        Llamar(est, "Cmbo_Tema_SelectionChangeCommitted", est.Cmbo_Tema, EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub Estudio_NavegaYGuardaEnBancoPersonal()
+        EnHilo(Sub()
+                   Dim est = Estudiar("RRGG")
+                   Assert.Equal({"Reglamento 1", "Todas"}, est.Cmbo_Tema.Items.Cast(Of String))
+                   Tema(est, 1)
+                   Assert.Equal(3, TOTALPreg)
+                   Assert.Contains("1. Pregunta RRGG 1", est.strBodyPrg.ToString())
+                   est.BtnNext.PerformClick()
+                   Assert.Contains("2. Pregunta RRGG 2", est.strBodyPrg.ToString())
+                   est.Txt_Ir_a.Text = "3"
+                   est.Btn_Ir_aPregunta.PerformClick()
+                   Assert.Contains("3. Pregunta RRGG 3", est.strBodyPrg.ToString())
+                   Dim textos As New List(Of String)
+                   Mensaje("OK", textos)
+                   est.Txt_Ir_a.Text = "9"
+                   est.Btn_Ir_aPregunta.PerformClick()
+                   Assert.Equal({"el número esta fuera de rango"}, textos)
+                   ' Saving question 3 to the personal bank.
+                   Llamar(est, "Pic_NoGuardado_Click", est.Pic_NoGuardado, EventArgs.Empty)
+                   Assert.Equal(1L, Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Nivel FROM Bco_RRGG WHERE Id = 3"))
+                   est.RB_Personal.Checked = True
+                   est.Cmbo_Asignatura.SelectedIndex = -1
+                   est.Cmbo_Asignatura.SelectedItem = "RRGG"
+                   Tema(est, 1)
+                   Assert.Equal({"3"}, LISTA_IDS_PREGUNTAS.Take(TOTALPreg))
+                   ' The end of the list.
+                   Mensaje("OK", textos)
+                   est.BtnNext.PerformClick()
+                   Assert.Equal("llego a la última pregunta", textos.Last())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bibliografia_SubtemaYTablaDelLibro()
+        EnHilo(Sub()
+                   Dim est = Estudiar("ESPECIALIDAD")
+                   Tema(est, 0)
+                   Assert.Equal({"I", "II", "Todas"}, est.Cmbo_Subtema.Items.Cast(Of String))
+                   est.Cmbo_Subtema.SelectedItem = "II"
+                   Llamar(est, "Cmbo_Subtema_SelectionChangeCommitted", est.Cmbo_Subtema, EventArgs.Empty)
+                   Assert.Equal(1, TOTALPreg)
+                   est.Btn_Reglam.PerformClick()
+                   Assert.Equal(2, est.DGV_1.Rows.Count)
+                   Assert.Contains("Manual párrafo dos", est.strB_ModLec.ToString())
+                   ' A book whose table is not in the file.
+                   Sql(DATOS_BD_ES.Replace("\", "/"), "DROP TABLE ME_001")
+                   Dim textos As New List(Of String)
+                   Mensaje("OK", textos, True)
+                   est.Btn_Reglam.PerformClick()
+                   Assert.Contains("El Manual/Reg Libro aún no está cargado en la base de datos.", textos)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Editores_CarganYGraban()
+        EnHilo(Sub()
+                   Dim est = Estudiar("RRGG", "admin")
+                   Tema(est, 1)
+                   Mensaje("OK", Nothing, True)
+                   Al(Function(f) TypeOf f Is Frm_Editor_Preguntas, Sub(f)
+                                                                        Dim ed = CType(f, Frm_Editor_Preguntas)
+                                                                        Assert.Equal("Pregunta RRGG 1", ed.RTextE_Pregunta.Text)
+                                                                        ed.RTextE_Pregunta.Text = "Pregunta cambiada"
+                                                                        ed.BtnE_Grabar.PerformClick()
+                                                                    End Sub)
+                   est.Btn_Editor.PerformClick()
+                   Assert.Equal("Pregunta cambiada", Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Pregunta FROM Bco_RRGG WHERE Id = 1"))
+                   Assert.Contains("Pregunta cambiada", est.strBodyPrg.ToString())
+
+                   Dim vistos As New List(Of String)
+                   Al(Function(f) TypeOf f Is Frm_Editor_Reg, Sub(f)
+                                                                  Dim ed = CType(f, Frm_Editor_Reg)
+                                                                  vistos.Add(ed.Txt_Id_Parr.Text)
+                                                                  ed.Btn_Siguiente.PerformClick()
+                                                                  vistos.Add(ed.Txt_Id_Parr.Text)
+                                                                  ed.Txt_Detalle.Text = "Detalle nuevo"
+                                                                  ed.Btn_Grabar_Ref.PerformClick()
+                                                                  ed.Close()
+                                                              End Sub)
+                   est.Btn_Editar_Reg.PerformClick()
+                   Assert.Equal({"P1", "P2"}, vistos)
+                   Assert.Equal("Detalle nuevo", Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Detalle FROM RE_001 WHERE Id = 2"))
+               End Sub)
+    End Sub
+End Class
