@@ -23,6 +23,7 @@ Module Ui
                                               fallo = ex
                                           End Try
                                           Application.DoEvents()
+                                          Mensaje("Yes", Nothing, True)
                                           CerrarTodo()
                                       End Sub)
         h.SetApartmentState(Threading.ApartmentState.STA)
@@ -76,6 +77,7 @@ Module Ui
 
     Public Sub Pulsar(f As Form, boton As String)
         Dim b = Todos(f).OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = boton)
+        If b Is Nothing Then b = Todos(f).OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK")
         If b Is Nothing Then f.Close() Else b.PerformClick()
     End Sub
 

@@ -53,6 +53,6 @@ Public Class Msj_Ayuda_Achica
         ' Runs the practice form's stopped-timer click handler on every close of this window,
         ' whatever closed it.
         Frm_Practicar.ImgTimerDetenido_Click(Frm_Practicar.ImgTimerDetenido, EventArgs.Empty)
-        CerrarDialogo(Me)
+        Me.Dispose()
     End Sub
 End Class
