@@ -42,4 +42,36 @@ Public Class Job03_Main
         Assert.Equal({"1 de 5", "5 de 5", "1 de 5"}, indicador)
         main.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub Salidas_ConfirmanYCarpetaDeReportes()
+        EnHilo(Sub()
+                   Preparar()
+                   Dim main = Entrenador.My.MyProject.Forms.F2_Main
+                   main.Show()
+                   Dim textos As New List(Of String)
+                   Mensaje("No", textos)
+                   main.Close()
+                   Assert.Equal({"¿Está seguro que desea salir del programa?"}, textos)
+                   Assert.True(main.Visible)
+
+                   Dim dialogo As String = Nothing
+                   Al(Function(f) f.GetType().Name = "DialogForm", Sub(f)
+                                                                              dialogo = f.GetType().Name
+                                                                              f.Close()
+                                                                          End Sub)
+                   main.Btn_FolderReporte.PerformClick()
+                   Assert.NotNull(dialogo)
+
+                   For Each boton In {main.Btn_Estudiar, main.Btn_Practicar}
+                       boton.PerformClick()
+                       Assert.False(main.Visible)
+                       Dim abierto = Application.OpenForms.Cast(Of Form).First(Function(f) f.Visible AndAlso (TypeOf f Is Frm_Estudiar OrElse TypeOf f Is Frm_Practicar))
+                       Mensaje("Yes", textos)
+                       abierto.Close()
+                       Assert.True(main.Visible)
+                   Next
+                   Assert.Equal(3, textos.Count)
+               End Sub)
+    End Sub
 End Class
