@@ -438,10 +438,9 @@ Public Class F1_Acceso
                                    ' Lógica de extracción...
                                    Dim destinationPath = Path.GetFullPath(Path.Combine(extractPath, entry.FullName))
                                    ' Entries whose full path falls outside extractPath are skipped
-                                   ' without notice. The comparison is ordinal and case-sensitive,
-                                   ' so extractPath must match the form GetFullPath returns, or
-                                   ' every entry is skipped.
-                                   If destinationPath.StartsWith(extractPath, StringComparison.Ordinal) Then
+                                   ' without notice. Both sides go through GetFullPath, so they
+                                   ' compare in the same form.
+                                   If destinationPath.StartsWith(Path.GetFullPath(extractPath), StringComparison.Ordinal) Then
                                        ' An empty Name means the entry is a folder, such as a
                                        ' FullName ending in "/".
                                        If entry.Name = "" Then

@@ -70,6 +70,8 @@ Module modConnection
             Dim ws As WebResponse
             wr = WebRequest.Create(mURL)
             ws = wr.GetResponse()
+            ' Closed at once: an open response holds one of the two connections a host allows.
+            ws.Close()
             VerificarConexionURL = True
         Catch ex As System.Net.WebException
             If ex.Status = WebExceptionStatus.NameResolutionFailure Then
