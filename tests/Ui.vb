@@ -17,6 +17,12 @@ Module Ui
     Public Sub EnHilo(cuerpo As Action)
         Dim fallo As Exception = Nothing
         Dim h As New Threading.Thread(Sub()
+                                          ' Mono keeps the control that WinForms' synchronization context posts
+                                          ' through in a static field, made on the first UI thread: it is made
+                                          ' again here so that Await continuations reach this thread.
+                                          Dim c As New Control()
+                                          Dim manija = c.Handle
+                                          GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, c)
                                           Try
                                               cuerpo()
                                           Catch ex As Exception
@@ -83,6 +89,20 @@ Module Ui
 
     Public Function Todos(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Todos(x)))
+    End Function
+
+    ''' <summary>Answers the program's prompts: message boxes by their text, the NA input box with na.</summary>
+    Public Function Responder(na As String, textos As List(Of String)) As Timer
+        Return Al(Function(f) f.Visible AndAlso (f.GetType().Name = "MessageBoxForm" OrElse Todos(f).OfType(Of TextBox).Any() AndAlso f.Text.Contains("Validación")),
+                  Sub(f)
+                      If f.GetType().Name = "MessageBoxForm" Then
+                          textos.Add(TextoDe(f))
+                          Pulsar(f, If(TextoDe(f).StartsWith("¿Desea Instalar"), "No", "Yes"))
+                      Else
+                          Todos(f).OfType(Of TextBox).First().Text = na
+                          Pulsar(f, "OK")
+                      End If
+                  End Sub, True)
     End Function
 
     ''' <summary>Pumps the message loop until hecho is true or the time runs out.</summary>

@@ -111,7 +111,7 @@ Module modConnection
     ''' </summary>
     Public Sub CerrarDialogo(f As Form)
         f.Close()
-        f.BeginInvoke(New MethodInvoker(AddressOf f.Dispose))
+        If f.IsHandleCreated Then f.BeginInvoke(New MethodInvoker(AddressOf f.Dispose)) Else f.Dispose()
     End Sub
 
     Public Sub OpenFolderReporte()

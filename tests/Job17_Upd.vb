@@ -1,0 +1,42 @@
+Imports System.Reflection
+
+''' <summary>Job 17: the updater Upd against the download-server stand-in (stubs/web/start).</summary>
+Public Class Job17_Upd
+    <Fact>
+    Public Sub Actualizador_DescargaAmbasYArranca()
+        EnHilo(Sub()
+                   Dim dir = Carpeta()
+                   Environment.CurrentDirectory = dir
+                   Dim upd As New Global.Upd.Frm_Upd()
+                   upd.Show()
+                   Assert.True(Esperar(Function() upd.IsDisposed OrElse upd.Lb_Mensajes.Text.StartsWith("Iniciando: E_x"), 60), upd.Lb_Mensajes.Text)
+                   For Each e In {"E_x86.exe", "E_x64.exe"}
+                       Assert.Equal(New FileInfo(Path.Combine(Raiz, "001_Entrenador", "src", "bin", "Debug", "net48", "Entrenador.exe")).Length, New FileInfo(Path.Combine(dir, e)).Length)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SinServidor_ArrancaCopiaLocalODaError()
+        For Each copiaLocal In {False, True}
+            EnHilo(Sub()
+                       Dim dir = Carpeta()
+                       Environment.CurrentDirectory = dir
+                       If copiaLocal Then File.WriteAllText(Path.Combine(dir, "E_x86.exe"), "")
+                       Dim textos As New List(Of String)
+                       Mensaje("OK", textos)
+                       Dim upd As New Global.Upd.Frm_Upd()
+                       ' A page no server answers stands for the server being down.
+                       GetType(Global.Upd.Frm_Upd).GetField("WEB_PAG", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(upd, "https://127.0.0.1:9/")
+                       upd.Show()
+                       Esperar(Function() textos.Count > 0 OrElse upd.IsDisposed OrElse upd.Lb_Mensajes.Text.Contains("recuperación"), 30)
+                       If copiaLocal Then
+                           Assert.True(upd.Lb_Mensajes.Text.Contains("recuperación") OrElse upd.IsDisposed, upd.Lb_Mensajes.Text & String.Join(",", textos))
+                           Assert.Empty(textos)
+                       Else
+                           Assert.StartsWith("No hay conexión y archivos locales faltantes", textos.Single())
+                       End If
+                   End Sub)
+        Next
+    End Sub
+End Class
