@@ -72,46 +72,46 @@ Partial Class Frm_Simular3_Examen
         'Rb_A
         '
         Me.Rb_A.Font = New System.Drawing.Font("Arial", 11.0!)
-        Me.Rb_A.Location = New System.Drawing.Point(20, 195)
+        Me.Rb_A.Location = New System.Drawing.Point(20, 190)
         Me.Rb_A.Name = "Rb_A"
-        Me.Rb_A.Size = New System.Drawing.Size(950, 48)
+        Me.Rb_A.Size = New System.Drawing.Size(950, 46)
         Me.Rb_A.Tag = "A"
         '
         'Rb_B
         '
         Me.Rb_B.Font = New System.Drawing.Font("Arial", 11.0!)
-        Me.Rb_B.Location = New System.Drawing.Point(20, 247)
+        Me.Rb_B.Location = New System.Drawing.Point(20, 238)
         Me.Rb_B.Name = "Rb_B"
-        Me.Rb_B.Size = New System.Drawing.Size(950, 48)
+        Me.Rb_B.Size = New System.Drawing.Size(950, 46)
         Me.Rb_B.Tag = "B"
         '
         'Rb_C
         '
         Me.Rb_C.Font = New System.Drawing.Font("Arial", 11.0!)
-        Me.Rb_C.Location = New System.Drawing.Point(20, 299)
+        Me.Rb_C.Location = New System.Drawing.Point(20, 286)
         Me.Rb_C.Name = "Rb_C"
-        Me.Rb_C.Size = New System.Drawing.Size(950, 48)
+        Me.Rb_C.Size = New System.Drawing.Size(950, 46)
         Me.Rb_C.Tag = "C"
         '
         'Rb_D
         '
         Me.Rb_D.Font = New System.Drawing.Font("Arial", 11.0!)
-        Me.Rb_D.Location = New System.Drawing.Point(20, 351)
+        Me.Rb_D.Location = New System.Drawing.Point(20, 334)
         Me.Rb_D.Name = "Rb_D"
-        Me.Rb_D.Size = New System.Drawing.Size(950, 48)
+        Me.Rb_D.Size = New System.Drawing.Size(950, 46)
         Me.Rb_D.Tag = "D"
         '
         'Rb_E
         '
         Me.Rb_E.Font = New System.Drawing.Font("Arial", 11.0!)
-        Me.Rb_E.Location = New System.Drawing.Point(20, 403)
+        Me.Rb_E.Location = New System.Drawing.Point(20, 382)
         Me.Rb_E.Name = "Rb_E"
-        Me.Rb_E.Size = New System.Drawing.Size(950, 48)
+        Me.Rb_E.Size = New System.Drawing.Size(950, 46)
         Me.Rb_E.Tag = "E"
         '
         'Btn_Anterior
         '
-        Me.Btn_Anterior.Location = New System.Drawing.Point(12, 470)
+        Me.Btn_Anterior.Location = New System.Drawing.Point(12, 435)
         Me.Btn_Anterior.Name = "Btn_Anterior"
         Me.Btn_Anterior.Size = New System.Drawing.Size(140, 34)
         Me.Btn_Anterior.Text = "< Anterior"
@@ -119,7 +119,7 @@ Partial Class Frm_Simular3_Examen
         '
         'Btn_Siguiente
         '
-        Me.Btn_Siguiente.Location = New System.Drawing.Point(160, 470)
+        Me.Btn_Siguiente.Location = New System.Drawing.Point(160, 435)
         Me.Btn_Siguiente.Name = "Btn_Siguiente"
         Me.Btn_Siguiente.Size = New System.Drawing.Size(140, 34)
         Me.Btn_Siguiente.Text = "Siguiente >"
@@ -127,7 +127,7 @@ Partial Class Frm_Simular3_Examen
         '
         'Btn_Terminar
         '
-        Me.Btn_Terminar.Location = New System.Drawing.Point(732, 470)
+        Me.Btn_Terminar.Location = New System.Drawing.Point(732, 435)
         Me.Btn_Terminar.Name = "Btn_Terminar"
         Me.Btn_Terminar.Size = New System.Drawing.Size(240, 34)
         Me.Btn_Terminar.Text = "TERMINAR INTENTO..."
@@ -140,7 +140,7 @@ Partial Class Frm_Simular3_Examen
         'Frm_Simular3_Examen
         '
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(984, 516)
+        Me.ClientSize = New System.Drawing.Size(984, 500)
         Me.ControlBox = False
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Lb_Asignatura, Me.Lb_Tiempo, Me.Lb_NumPregunta, Me.Txt_Pregunta, Me.Rb_A, Me.Rb_B, Me.Rb_C, Me.Rb_D, Me.Rb_E, Me.Btn_Anterior, Me.Btn_Siguiente, Me.Btn_Terminar})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
