@@ -22,6 +22,7 @@ Public Class Job05_Estudiar
                    Tema(est, 1)
                    Assert.Equal(3, TOTALPreg)
                    Assert.Contains("1. Pregunta RRGG 1", est.strBodyPrg.ToString())
+                   Assert.Contains("Texto del párrafo uno", est.strB_RTrad.ToString())
                    est.BtnNext.PerformClick()
                    Assert.Contains("2. Pregunta RRGG 2", est.strBodyPrg.ToString())
                    est.Txt_Ir_a.Text = "3"
@@ -59,10 +60,18 @@ Public Class Job05_Estudiar
                    est.Btn_Reglam.PerformClick()
                    Assert.Equal(2, est.DGV_1.Rows.Count)
                    Assert.Contains("Manual párrafo dos", est.strB_ModLec.ToString())
+                   ' Save as HTML, through the save dialog.
+                   Dim html = Path.Combine(Environment.CurrentDirectory, "Reporte", "biblio.html")
+                   Al(Function(f) f.GetType().Name = "DialogForm", Sub(f)
+                                                                      Todos(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = html
+                                                                      Pulsar(f, "Save")
+                                                                  End Sub)
+                   Dim textos As New List(Of String)
+                   Mensaje("No", textos, True)
+                   Llamar(est, "SaveHtml_Click", est.SaveHtml, EventArgs.Empty)
+                   Assert.Contains("Manual párrafo uno", File.ReadAllText(html))
                    ' A book whose table is not in the file.
                    Sql(DATOS_BD_ES.Replace("\", "/"), "DROP TABLE ME_001")
-                   Dim textos As New List(Of String)
-                   Mensaje("OK", textos, True)
                    est.Btn_Reglam.PerformClick()
                    Assert.Contains("El Manual/Reg Libro aún no está cargado en la base de datos.", textos)
                End Sub)
@@ -97,6 +106,23 @@ Public Class Job05_Estudiar
                    est.Btn_Editar_Reg.PerformClick()
                    Assert.Equal({"P1", "P2"}, vistos)
                    Assert.Equal("Detalle nuevo", Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Detalle FROM RE_001 WHERE Id = 2"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Filtros_Tipo3YSubtemaTodas()
+        EnHilo(Sub()
+                   Dim est = Estudiar("INGLÉS")
+                   EXAMEN_1 = "INGLÉS"
+                   Tema(est, 0)
+                   est.Cmbo_Subtema.SelectedItem = "Todas"
+                   Llamar(est, "Cmbo_Subtema_SelectionChangeCommitted", est.Cmbo_Subtema, EventArgs.Empty)
+                   Assert.Equal(3, TOTALPreg)
+                   ' INGLÉS shows the translation.
+                   Assert.Contains("P1", est.strB_RTrad.ToString())
+                   TPREG_elegida = "3"
+                   Tema(est, 2)
+                   Assert.Equal(4, TOTALPreg)
                End Sub)
     End Sub
 End Class
