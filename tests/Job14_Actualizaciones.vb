@@ -3,26 +3,28 @@
 ''' program update, which the licence server refuses.
 ''' </summary>
 Public Class Job14_Actualizaciones
+    ''' <summary>The main menu over small banks, with its prompts answered with the NA na.</summary>
+    Private Function Principal(na As String, textos As List(Of String)) As F2_Main
+        Preparar()
+        Dim main As New F2_Main()
+        main.Show()
+        Responder(na, textos)
+        Return main
+    End Function
+
     <Fact>
     Public Sub ActualizarBancos_LicenciaRechazada()
         EnHilo(Sub()
-                   Preparar()
-                   Dim main As New F2_Main()
-                   main.Show()
                    Dim textos As New List(Of String)
-                   Responder("123456789", textos)
+                   Dim main = Principal("123456789", textos)
                    main.Btn_Desc_RRGG_Ingles.PerformClick()
                    main.Btn_Desc_Esp.PerformClick()
                    Assert.Equal(2, textos.Where(Function(t) t.StartsWith("Esta copia del ENTRENADOR no tiene licencia valida")).Count())
-                   Assert.False(File.Exists(FILE_INI))
+                   Assert.False(File.Exists(Path.Combine(Environment.CurrentDirectory, "Econfig.dll")))
                End Sub)
         EnHilo(Sub()
-                   Preparar()
-                   Dim main As New F2_Main()
-                   main.Show()
                    Dim textos As New List(Of String)
-                   Responder("12", textos)
-                   main.Btn_Desc_RRGG_Ingles.PerformClick()
+                   Principal("12", textos).Btn_Desc_RRGG_Ingles.PerformClick()
                    Assert.Equal("NA incorrecto, verifique sus datos", textos.Last())
                End Sub)
     End Sub
@@ -30,12 +32,8 @@ Public Class Job14_Actualizaciones
     <Fact>
     Public Sub ActualizarPrograma_NuevaVersionYLicenciaRechazada()
         EnHilo(Sub()
-                   Preparar()
-                   Dim main As New F2_Main()
-                   main.Show()
                    Dim textos As New List(Of String)
-                   Responder("123456789", textos)
-                   main.Btn_ActualizaEntrenador.PerformClick()
+                   Principal("123456789", textos).Btn_ActualizaEntrenador.PerformClick()
                    Assert.StartsWith("Hay una nueva versión disponible", textos(0))
                    Assert.StartsWith("Esta copia del ENTRENADOR no tiene licencia valida", textos.Last())
                End Sub)
