@@ -35,7 +35,7 @@ Public Class Job05_Estudiar
                    Assert.Equal({"el número esta fuera de rango"}, textos)
                    ' Saving question 3 to the personal bank.
                    Llamar(est, "Pic_NoGuardado_Click", est.Pic_NoGuardado, EventArgs.Empty)
-                   Assert.Equal(1L, Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Nivel FROM Bco_RRGG WHERE Id = 3"))
+                   Assert.Equal(1L, Escalar(DATOS_BD_IR, "SELECT Nivel FROM Bco_RRGG WHERE Id = 3"))
                    est.RB_Personal.Checked = True
                    est.Cmbo_Asignatura.SelectedIndex = -1
                    est.Cmbo_Asignatura.SelectedItem = "RRGG"
@@ -71,7 +71,7 @@ Public Class Job05_Estudiar
                    Llamar(est, "SaveHtml_Click", est.SaveHtml, EventArgs.Empty)
                    Assert.Contains("Manual párrafo uno", File.ReadAllText(html))
                    ' A book whose table is not in the file.
-                   Sql(DATOS_BD_ES.Replace("\", "/"), "DROP TABLE ME_001")
+                   Sql(DATOS_BD_ES, "DROP TABLE ME_001")
                    est.Btn_Reglam.PerformClick()
                    Assert.Contains("El Manual/Reg Libro aún no está cargado en la base de datos.", textos)
                End Sub)
@@ -90,7 +90,7 @@ Public Class Job05_Estudiar
                                                                         ed.BtnE_Grabar.PerformClick()
                                                                     End Sub)
                    est.Btn_Editor.PerformClick()
-                   Assert.Equal("Pregunta cambiada", Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Pregunta FROM Bco_RRGG WHERE Id = 1"))
+                   Assert.Equal("Pregunta cambiada", Escalar(DATOS_BD_IR, "SELECT Pregunta FROM Bco_RRGG WHERE Id = 1"))
                    Assert.Contains("Pregunta cambiada", est.strBodyPrg.ToString())
 
                    Dim vistos As New List(Of String)
@@ -105,7 +105,7 @@ Public Class Job05_Estudiar
                                                               End Sub)
                    est.Btn_Editar_Reg.PerformClick()
                    Assert.Equal({"P1", "P2"}, vistos)
-                   Assert.Equal("Detalle nuevo", Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Detalle FROM RE_001 WHERE Id = 2"))
+                   Assert.Equal("Detalle nuevo", Escalar(DATOS_BD_IR, "SELECT Detalle FROM RE_001 WHERE Id = 2"))
                End Sub)
     End Sub
 

@@ -7,7 +7,7 @@ Public Class Job07_Abreviaturas
     Public Sub Abreviaturas_Filtra()
         EnHilo(Sub()
                    Preparar()
-                   Sql(DATOS_BD_IR.Replace("\", "/"), "INSERT INTO zAbreviaturas VALUES (1,'Batallón','Btn','RE-001',''),(2,'Compañía','Cía','RE-001','')")
+                   Sql(DATOS_BD_IR, "INSERT INTO zAbreviaturas VALUES (1,'Batallón','Btn','RE-001',''),(2,'Compañía','Cía','RE-001','')")
                    Dim abrev As New Frm_ZAbreviaturas()
                    abrev.Show()
                    Dim grid = Todos(abrev).OfType(Of DataGridView).Single()

@@ -28,7 +28,7 @@ Public Class Job10_Practicar
                                                             End Sub, True)
                    Dim primera = LISTA_IDS_PREGUNTAS(0)
                    Llamar(p, "PreteclaCual", letra())
-                   Assert.Equal(1L, Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Nivel FROM Bco_RRGG WHERE Id = " & primera))
+                   Assert.Equal(1L, Escalar(DATOS_BD_IR, "SELECT Nivel FROM Bco_RRGG WHERE Id = " & primera))
                    guardar = False
                    ' Missed twice, then answered: it counts as incorrect.
                    Llamar(p, "PreteclaCual", otra())
@@ -84,7 +84,7 @@ Public Class Job10_Practicar
         EnHilo(Sub()
                    Dim dir = Preparar()
                    FILE_BACKUP_IR = dir & "\BcoPersonal_IR.json" : FILE_BACKUP_ES = dir & "\BcoPersonal_ES.json"
-                   Dim ir = DATOS_BD_IR.Replace("\", "/")
+                   Dim ir = DATOS_BD_IR
                    Sql(ir, "UPDATE Bco_RRGG SET Nivel = 1 WHERE Id = 2", "UPDATE ""Bco_INGLÉS"" SET Nivel = 1 WHERE Id = 4")
                    Dim herr As New Frm_Herramientas()
                    herr.Show()

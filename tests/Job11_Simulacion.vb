@@ -19,7 +19,7 @@ Public Class Job11_Simulacion
 
     ''' <summary>Answers question i with its right letter when bien, else with another one.</summary>
     Private Sub Responder(ex As Frm_Simular3_Examen, bien As Boolean)
-        Dim correcta = CStr(Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT Respuesta FROM zExam WHERE Id = " & ex.Lb_NumPregunta.Text.Split(" "c)(1)))
+        Dim correcta = CStr(Escalar(DATOS_BD_IR, "SELECT Respuesta FROM zExam WHERE Id = " & ex.Lb_NumPregunta.Text.Split(" "c)(1)))
         Dim letra = If(bien, correcta, If(correcta = "A", "B", "A"))
         ex.Controls.OfType(Of RadioButton).Single(Function(r) CStr(r.Tag) = letra).Checked = True
         If ex.Btn_Siguiente.Enabled Then ex.Btn_Siguiente.PerformClick()
@@ -36,7 +36,7 @@ Public Class Job11_Simulacion
                    Dim m = Menu()
                    Dim ex = Abrir(m, "Lb_Exam_Ingles")
                    Assert.Equal(3 * 60, TIEMPOEXAMEN)
-                   Assert.Equal(3L, Escalar(DATOS_BD_IR.Replace("\", "/"), "SELECT COUNT(*) FROM zExam"))
+                   Assert.Equal(3L, Escalar(DATOS_BD_IR, "SELECT COUNT(*) FROM zExam"))
                    Responder(ex, True) : Responder(ex, False) : Responder(ex, True)
                    Enviar(ex, "CANCELAR")
                    Assert.False(ex.IsDisposed)

@@ -17,7 +17,7 @@ Public Class ModConnectionTests
     <Fact>
     Public Sub Conteos_TablasYBancoPersonal()
         Preparar()
-        Sql(DATOS_BD_IR.Replace("\", "/"), "UPDATE ""Bco_RRGG"" SET Nivel = 1 WHERE Id IN (1, 4)")
+        Sql(DATOS_BD_IR, "UPDATE ""Bco_RRGG"" SET Nivel = 1 WHERE Id IN (1, 4)")
         Assert.True(DoesTableExist("RE_001", CONSTRING & DATOS_BD_IR & JETOLE))
         Assert.False(DoesTableExist("NO_HAY", CONSTRING & DATOS_BD_IR & JETOLE))
         Assert.Equal(4, ContarPreguntasTabla_filtro(DATOS_BD_IR, "Bco_INGLÉS", Nothing))

@@ -131,7 +131,7 @@ Module Ui
     End Function
 
     Public Sub Sql(archivo As String, ParamArray sentencias() As String)
-        Using con As New SqliteConnection("Data Source=" & archivo)
+        Using con As New SqliteConnection("Data Source=" & archivo.Replace("\", "/"))
             con.Open()
             For Each s In sentencias
                 Using cmd As New SqliteCommand(s, con)
@@ -142,7 +142,7 @@ Module Ui
     End Sub
 
     Public Function Escalar(archivo As String, consulta As String) As Object
-        Using con As New SqliteConnection("Data Source=" & archivo)
+        Using con As New SqliteConnection("Data Source=" & archivo.Replace("\", "/"))
             con.Open()
             Using cmd As New SqliteCommand(consulta, con)
                 Return cmd.ExecuteScalar()
@@ -163,7 +163,7 @@ Module Ui
         Dim acr = If(grado = "T1", "TCO1", grado)
         DATOS_BD_IR = dir & "\Banco\2026_Asc_" & acr & "_IR.accdb"
         DATOS_BD_ES = dir & "\Banco\2026_Asc_" & acr & "_Inf.accdb"
-        Dim ir = DATOS_BD_IR.Replace("\", "/"), es = DATOS_BD_ES.Replace("\", "/")
+        Dim ir = DATOS_BD_IR, es = DATOS_BD_ES
         Sql(ir, File.ReadAllText(Path.Combine(Raiz, "001_Entrenador", "Banco", "Banco_IR.sql")),
             "INSERT INTO ""0_Actualizado_Bco"" VALUES (1, '2026-11-20 00:00:00', '2026-11-21 00:00:00')",
             "INSERT INTO T_Examen_Datos VALUES (1, '2027-03-15 00:00:00', 1)",

@@ -2,7 +2,6 @@
 ' System.Data.OleDb is not implemented). It declares the System.Data.OleDb members that
 ' Entrenador calls and hands the work to SQLite through Mono.Data.Sqlite: a bank file *.accdb is
 ' a SQLite file. The Access forms of SQL that the program sends are rewritten for SQLite here.
-Imports System.Data.Common
 Imports System.IO
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -170,7 +169,10 @@ Namespace Global.System.Data.OleDb
             Dim partes() As String = CommandText.Split("'"c)
             For i As Integer = 0 To partes.Length - 1 Step 2
                 Dim s As String = partes(i)
-                s = Regex.Replace(s, "\?|@\w+", Function(m) "@p" & Threading.Interlocked.Increment(n) - 1)
+                s = Regex.Replace(s, "\?|@\w+", Function(m)
+                                                     n += 1
+                                                     Return "@p" & (n - 1)
+                                                 End Function)
                 s = Regex.Replace(s, "RND\s*\(\s*-\s*TIMER\s*\(\s*\)\s*\*\s*\w+\s*\)", "RANDOM()", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "(?<![\w\[.])(\d+_\w+)", "[$1]")
                 s = Regex.Replace(s, "ALTER\s+TABLE\s+(\w+)\s+ALTER\s+COLUMN\s+\w+\s+COUNTER\s*\([^)]*\)", "DELETE FROM sqlite_sequence WHERE name = '$1'", RegexOptions.IgnoreCase)
