@@ -323,15 +323,15 @@ Public Class F1_Acceso
             ' Each FILE_DOWNLOAD value tells Frm_Descarga which file to fetch. ShowDialog blocks
             ' until that download ends, so the checks run one after another.
             ModVarGen.FILE_DOWNLOAD = 1
-            Frm_Descarga.ShowDialog()
+            Using d As New Frm_Descarga() : d.ShowDialog() : End Using
         End If
         If Not File.Exists(ModVarGen.DATOS_BD_ES) Then
             ModVarGen.FILE_DOWNLOAD = 2
-            Frm_Descarga.ShowDialog()
+            Using d As New Frm_Descarga() : d.ShowDialog() : End Using
         End If
         If Not File.Exists(ModVarGen.FILE_UPDATE) Then
             ModVarGen.FILE_DOWNLOAD = 5
-            Frm_Descarga.ShowDialog()
+            Using d As New Frm_Descarga() : d.ShowDialog() : End Using
         End If
         ' Extraction happens only when the zip was missing and has just been downloaded. An
         ' existing zip is never extracted again. If the download left no zip, OpenRead fails and
@@ -339,7 +339,7 @@ Public Class F1_Acceso
         If Not File.Exists(ModVarGen.ZIP_IMAGEN) Then
             ' Descarga el archivo .zip de imágenes
             ModVarGen.FILE_DOWNLOAD = 7
-            Frm_Descarga.ShowDialog()
+            Using d As New Frm_Descarga() : d.ShowDialog() : End Using
             ' Extrae la imagen del .zip en la carpeta del usuario
             Cursor = Cursors.WaitCursor
             Using ventanaProgreso As New Frm_Progreso()
@@ -370,7 +370,7 @@ Public Class F1_Acceso
         ' Verifica si existe el archivo .pdf en la carpeta Manual de la raiz del programa
         If Not File.Exists(ModVarGen.FILE_MANUAL) Then
             ModVarGen.FILE_DOWNLOAD = 8
-            Frm_Descarga.ShowDialog()
+            Using d As New Frm_Descarga() : d.ShowDialog() : End Using
         End If
         ' Both databases must exist. Otherwise only the message is shown and no subject data is
         ' loaded.

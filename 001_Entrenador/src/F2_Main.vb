@@ -61,7 +61,7 @@ Public Class F2_Main
                     Try
                         Dim myResponse As WebResponse = myRequest.GetResponse
                         FILE_DOWNLOAD = 4
-                        Frm_Descarga.ShowDialog()
+                        Using d As New Frm_Descarga() : d.ShowDialog() : End Using
                         Shell(FILE_UPDATE, vbNormalFocus)
                         If Not Timer_CheckTime Is Nothing Then
                             ' Detén el temporizador si está en ejecución
@@ -203,11 +203,11 @@ Public Class F2_Main
                 Try
                     Dim myResponse As WebResponse = myRequest.GetResponse
                     FILE_DOWNLOAD = 4
-                    Frm_Descarga.ShowDialog()
+                    Using d As New Frm_Descarga() : d.ShowDialog() : End Using
                     Dim exito As Boolean = GestorEstadoGuardadas.ExportarEstadoGuardadasGlobal(DATOS_BD_IR, FILE_BACKUP_IR, CONSTRING & DATOS_BD_IR & JETOLE & PwdKey)
                     If File.Exists(DATOS_BD_IR) Then File.Delete(DATOS_BD_IR)
                     FILE_DOWNLOAD = 1
-                    Frm_Descarga.ShowDialog()
+                    Using d As New Frm_Descarga() : d.ShowDialog() : End Using
                     ActFechaBcos_contador()
                     'restaurar los estados guardados:
                     If exito Then
@@ -237,11 +237,11 @@ Public Class F2_Main
                 Try
                     Dim myResponse As WebResponse = myRequest.GetResponse
                     FILE_DOWNLOAD = 4
-                    Frm_Descarga.ShowDialog()
+                    Using d As New Frm_Descarga() : d.ShowDialog() : End Using
                     Dim exito As Boolean = GestorEstadoGuardadas.ExportarEstadoGuardadasGlobal(DATOS_BD_ES, FILE_BACKUP_ES, CONSTRING & DATOS_BD_ES & JETOLE & PwdKey)
                     If File.Exists(DATOS_BD_ES) Then File.Delete(DATOS_BD_ES)
                     FILE_DOWNLOAD = 2
-                    Frm_Descarga.ShowDialog()
+                    Using d As New Frm_Descarga() : d.ShowDialog() : End Using
                     ActFechaBcos_contador()
                     'restaurar los estados guardados:
                     If exito Then

@@ -37,7 +37,7 @@ Public Class Frm_Herramientas
         ModVarGen.FILE_DOWNLOAD = 3 'Le paso EL PARCHE POSICION 3 en el arreglo de descarga
 
         'Descargo el parche
-        Frm_Descarga.ShowDialog()
+        Using d As New Frm_Descarga() : d.ShowDialog() : End Using
         Btn_DescargaOLEDB.Enabled = False
         Dim result As DialogResult
 
@@ -69,7 +69,7 @@ Public Class Frm_Herramientas
 
         ModVarGen.FILE_DOWNLOAD = 7 'Le paso ImagenesRRGG.zip en el Arreglo Array de descargas del modulo de Descarga
 
-        Frm_Descarga.ShowDialog()
+        Using d As New Frm_Descarga() : d.ShowDialog() : End Using
 
         'borro la carpeta de imagenes si existe:
         If IO.Directory.Exists(CARPETA_IMAGEN) Then
