@@ -33,9 +33,16 @@ Public Class Job14_Actualizaciones
     Public Sub ActualizarPrograma_NuevaVersionYLicenciaRechazada()
         EnHilo(Sub()
                    Dim textos As New List(Of String)
-                   Principal("123456789", textos).Btn_ActualizaEntrenador.PerformClick()
-                   Assert.StartsWith("Hay una nueva versión disponible", textos(0))
-                   Assert.StartsWith("Esta copia del ENTRENADOR no tiene licencia valida", textos.Last())
+                   Dim main = Principal("123456789", textos)
+                   ' Three checks in one session: each one answers at once.
+                   For vez = 1 To 3
+                       textos.Clear()
+                       Dim reloj = Diagnostics.Stopwatch.StartNew()
+                       main.Btn_ActualizaEntrenador.PerformClick()
+                       Assert.InRange(reloj.Elapsed.TotalSeconds, 0, 10)
+                       Assert.StartsWith("Hay una nueva versión disponible", textos(0))
+                       Assert.StartsWith("Esta copia del ENTRENADOR no tiene licencia valida", textos.Last())
+                   Next
                End Sub)
     End Sub
 End Class

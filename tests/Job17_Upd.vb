@@ -6,13 +6,23 @@ Public Class Job17_Upd
     Public Sub Actualizador_DescargaAmbasYArranca()
         EnHilo(Sub()
                    Dim dir = Carpeta()
+                   Dim salida = Path.Combine(Raiz, "001_Entrenador", "src", "bin", "Debug", "net48")
+                   ' The run folder holds the program's build output, as an installed copy does.
+                   For Each f In Directory.GetFiles(salida)
+                       File.Copy(f, Path.Combine(dir, Path.GetFileName(f)))
+                   Next
                    Environment.CurrentDirectory = dir
                    Dim upd As New Global.Upd.Frm_Upd()
                    upd.Show()
                    Assert.True(Esperar(Function() upd.IsDisposed OrElse upd.Lb_Mensajes.Text.StartsWith("Iniciando: E_x"), 60), upd.Lb_Mensajes.Text)
                    For Each e In {"E_x86.exe", "E_x64.exe"}
-                       Assert.Equal(New FileInfo(Path.Combine(Raiz, "001_Entrenador", "src", "bin", "Debug", "net48", "Entrenador.exe")).Length, New FileInfo(Path.Combine(dir, e)).Length)
+                       Assert.Equal(New FileInfo(Path.Combine(salida, "Entrenador.exe")).Length, New FileInfo(Path.Combine(dir, e)).Length)
                    Next
+                   ' The started program still runs (at its licence refusal) a few seconds later.
+                   Threading.Thread.Sleep(5000)
+                   Dim iniciado = Diagnostics.Process.GetProcesses().SingleOrDefault(Function(p) File.Exists($"/proc/{p.Id}/cmdline") AndAlso File.ReadAllText($"/proc/{p.Id}/cmdline").Contains(dir & "/E_x"))
+                   Assert.NotNull(iniciado)
+                   iniciado.Kill()
                End Sub)
     End Sub
 

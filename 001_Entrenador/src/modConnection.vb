@@ -89,6 +89,7 @@ Module modConnection
 
         Dim txtFromURL As String
         txtFromURL = reader.ReadToEnd
+        response.Close()
 
         Dim VersionActual = Application.ProductVersion
         If txtFromURL.Contains(VersionActual) Then
