@@ -29,18 +29,31 @@ Public Class Job03_Main
         Assert.Equal(DESARROLLADOR, acerca)
 
         Dim indicador As New List(Of String)
+        ' One step a tick, so that the dialog's own loop handles each key as it handles the keyboard's.
+        Dim paso = 0
         Al(Function(f) TypeOf f Is Frm_Dtva, Sub(f)
                                                  Dim d = CType(f, Frm_Dtva)
                                                  indicador.Add(d.lblIndicator.Text)
-                                                 d.btnAnterior.PerformClick()
-                                                 indicador.Add(d.lblIndicator.Text)
-                                                 d.btnSiguiente.PerformClick()
-                                                 indicador.Add(d.lblIndicator.Text)
-                                                 d.Close()
-                                             End Sub)
+                                                 paso += 1
+                                                 Select Case paso
+                                                     Case 1 : d.btnAnterior.PerformClick()
+                                                     Case 2 : d.btnSiguiente.PerformClick()
+                                                     Case 3 : Tecla(d.ActiveControl, Keys.Right)
+                                                     Case 4 : Tecla(d.ActiveControl, Keys.Left)
+                                                     Case Else : d.Close()
+                                                 End Select
+                                             End Sub, True)
         main.Btn_Dtva.PerformClick()
-        Assert.Equal({"1 de 5", "5 de 5", "1 de 5"}, indicador)
+        Assert.Equal({"1 de 5", "5 de 5", "1 de 5", "2 de 5", "1 de 5"}, indicador)
         main.Dispose()
+    End Sub
+
+    ''' <summary>Posts a key press to a control's window, as the keyboard does.</summary>
+    Private Sub Tecla(c As Control, tecla As Keys)
+        Dim winforms = GetType(Control).Assembly
+        Dim msg = winforms.GetType("System.Windows.Forms.Msg")
+        Dim postear = winforms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        postear.Invoke(Nothing, {c.Handle, [Enum].ToObject(msg, &H100), New IntPtr(tecla), IntPtr.Zero})
     End Sub
 
     <Fact>

@@ -36,8 +36,12 @@ Public Class Job05_Estudiar
                    ' Saving question 3 to the personal bank.
                    Llamar(est, "Pic_NoGuardado_Click", est.Pic_NoGuardado, EventArgs.Empty)
                    Assert.Equal(1L, Escalar(DATOS_BD_IR, "SELECT Nivel FROM Bco_RRGG WHERE Id = 3"))
+                   ' Unsaved and saved again without moving.
+                   Llamar(est, "Pic_Guardado_Click", est.Pic_Guardado, EventArgs.Empty)
+                   Assert.Equal(0L, Escalar(DATOS_BD_IR, "SELECT Nivel FROM Bco_RRGG WHERE Id = 3"))
+                   Llamar(est, "Pic_NoGuardado_Click", est.Pic_NoGuardado, EventArgs.Empty)
+                   ' The personal bank, with the same subject chosen again.
                    est.RB_Personal.Checked = True
-                   est.Cmbo_Asignatura.SelectedIndex = -1
                    est.Cmbo_Asignatura.SelectedItem = "RRGG"
                    Tema(est, 1)
                    Assert.Equal({"3"}, LISTA_IDS_PREGUNTAS.Take(TOTALPreg))
@@ -57,9 +61,13 @@ Public Class Job05_Estudiar
                    est.Cmbo_Subtema.SelectedItem = "II"
                    Llamar(est, "Cmbo_Subtema_SelectionChangeCommitted", est.Cmbo_Subtema, EventArgs.Empty)
                    Assert.Equal(1, TOTALPreg)
-                   est.Btn_Reglam.PerformClick()
-                   Assert.Equal(2, est.DGV_1.Rows.Count)
-                   Assert.Contains("Manual párrafo dos", est.strB_ModLec.ToString())
+                   ' Pressed twice, with the panel closed in between: the rows both times.
+                   For vez = 1 To 2
+                       est.Btn_Reglam.PerformClick()
+                       Assert.Equal(2, est.DGV_1.Rows.Count)
+                       Assert.Contains("Manual párrafo dos", est.strB_ModLec.ToString())
+                       If vez = 1 Then Llamar(est, "Btn_OcultaPnlBiblioDes_Click", est.Btn_OcultaPnlBiblioDes, EventArgs.Empty)
+                   Next
                    ' Save as HTML, through the save dialog.
                    Dim html = Path.Combine(Environment.CurrentDirectory, "Reporte", "biblio.html")
                    Al(Function(f) f.GetType().Name = "DialogForm", Sub(f)

@@ -13,8 +13,11 @@ Public Class Job07_Abreviaturas
                    Dim grid = Todos(abrev).OfType(Of DataGridView).Single()
                    Dim filas = Function() grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow AndAlso r.Visible)
                    Assert.True(Esperar(Function() filas() = 2, 5), "carga " & filas())
-                   abrev.txtBuscar.Text = "Cía"
-                   Assert.True(Esperar(Function() filas() = 1, 5), "filtro " & filas())
+                   ' A search with no match, one that matches, then the empty search that shows all.
+                   For Each paso In {("RI-10", 0), ("Cía", 1), ("", 2)}
+                       abrev.txtBuscar.Text = paso.Item1
+                       Assert.True(Esperar(Function() filas() = paso.Item2, 5), paso.Item1 & ": " & filas())
+                   Next
                End Sub)
     End Sub
 End Class

@@ -51,6 +51,12 @@ Public Class Frm_Dtva
         End Select
     End Sub
 
+    Private Sub Controles_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles btnAnterior.PreviewKeyDown, btnSiguiente.PreviewKeyDown, Link_JEDUCE.PreviewKeyDown
+        ' Left and Right would move the focus between the controls; as input keys they reach the
+        ' form's KeyDown (KeyPreview).
+        If e.KeyCode = Keys.Left OrElse e.KeyCode = Keys.Right Then e.IsInputKey = True
+    End Sub
+
     Private Sub Link_JEDUCE_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Link_JEDUCE.LinkClicked
         ' Direccion web de la dtva
         System.Diagnostics.Process.Start("https://drive.google.com/drive/folders/YOUR_FOLDER_ID")

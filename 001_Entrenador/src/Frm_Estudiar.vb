@@ -650,6 +650,7 @@ Public Class Frm_Estudiar
         End If
     End Sub
     Private Sub LimpiaCmboSelBcoPrinPer()
+        Cmbo_Asignatura.SelectedIndex = -1
         Cmbo_Asignatura.Text = "--Seleccione una Asignatura--"
         Cmbo_Tema.Items.Clear()
         Cmbo_Tema.Text = ""
@@ -735,6 +736,8 @@ Public Class Frm_Estudiar
             Pnl_BiblioDes.Visible = True
             DGV_1.DataSource = Nothing
             DGV_1.Rows.Clear()
+            ' DGV_TituloCol_Asignatura turned generation off; the new fill makes the columns again.
+            DGV_1.AutoGenerateColumns = True
             strB_ModTab.Clear()
 
             DataGridProperty(DGV_1)
@@ -1214,6 +1217,7 @@ Public Class Frm_Estudiar
 
                 Data_com = New OleDbCommand(SQlCad, ObtenerConexionPorAsignatura)
                 Data_com.ExecuteNonQuery()
+                NIVELPREG = nuevoNivelPreg
 
                 ContarTodoEstudiar()
 

@@ -1195,6 +1195,7 @@ Public Class Frm_Practicar
     ''' Clears subject, theme and subtopic so nothing chosen for the other bank carries over.
     ''' </summary>
     Private Sub LimpiaCmboSelBcoPrinPer()
+        Cmbo_Asignatura.SelectedIndex = -1
         Cmbo_Asignatura.Text = "--Seleccione una Asignatura--"
         Cmbo_Tema.Items.Clear()
         Cmbo_Tema.Text = ""

@@ -127,6 +127,7 @@ Public Class Frm_ZAbreviaturas
         dgvAbreviaturas.AllowUserToOrderColumns = False
         dgvAbreviaturas.AllowUserToResizeColumns = False
         dgvAbreviaturas.AllowUserToResizeRows = False
+        dgvAbreviaturas.AllowUserToAddRows = False
 
         ' Seleccionar toda la fila al hacer clic 
         dgvAbreviaturas.SelectionMode = DataGridViewSelectionMode.FullRowSelect
