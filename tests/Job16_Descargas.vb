@@ -23,10 +23,8 @@ Public Class Job16_Descargas
                        acceso.txtPassword.Text = "1234"
                        acceso.BtnLogin.PerformClick()
                        Assert.True(Esperar(Function() Application.OpenForms.OfType(Of F2_Main).Any(), 90), String.Join(", ", titulos))
-                       For Each f In {"Banco/2026_Asc_TCO1_IR.accdb|.a_Bancos_2026", "Banco/2026_Asc_TCO1_Inf.accdb|.a_Bancos_2026", "Upd.exe|.a_Actualizar_2026", "Imagen_Inf.zip|.a_Imagen_2026", "Manual de Usuario del Entrenador.pdf|.a_Actualizar_2026"}
-                           Dim partes = f.Split("|"c)
-                           Dim servido = Path.Combine("/var/tmp/entrenador-web/www", partes(1), Path.GetFileName(partes(0)))
-                           Assert.Equal(New FileInfo(servido).Length, New FileInfo(Path.Combine(dir, partes(0))).Length)
+                       For Each f In {("Banco", ".a_Bancos_2026", "2026_Asc_TCO1_IR.accdb"), ("Banco", ".a_Bancos_2026", "2026_Asc_TCO1_Inf.accdb"), ("", ".a_Actualizar_2026", "Upd.exe"), ("", ".a_Imagen_2026", "Imagen_Inf.zip"), ("", ".a_Actualizar_2026", "Manual de Usuario del Entrenador.pdf")}
+                           Assert.Equal(New FileInfo(Path.Combine(Servidor, f.Item2, f.Item3)).Length, New FileInfo(Path.Combine(dir, f.Item1, f.Item3)).Length)
                        Next
                        Assert.True(File.Exists(Path.Combine(dir, "Imagen/RE_001_1.png")))
                        Dim main = Application.OpenForms.OfType(Of F2_Main).Single()

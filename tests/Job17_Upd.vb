@@ -16,7 +16,7 @@ Public Class Job17_Upd
                    upd.Show()
                    Assert.True(Esperar(Function() upd.IsDisposed OrElse upd.Lb_Mensajes.Text.StartsWith("Iniciando: E_x"), 60), upd.Lb_Mensajes.Text)
                    For Each e In {"E_x86.exe", "E_x64.exe"}
-                       Assert.Equal(New FileInfo("/var/tmp/entrenador-web/www/.2026_UpdExe_Asc/" & e).Length, New FileInfo(Path.Combine(dir, e)).Length)
+                       Assert.Equal(New FileInfo(Path.Combine(Servidor, ".2026_UpdExe_Asc", e)).Length, New FileInfo(Path.Combine(dir, e)).Length)
                    Next
                    ' The started program still runs (at its licence refusal) a few seconds later.
                    Threading.Thread.Sleep(5000)

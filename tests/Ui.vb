@@ -9,6 +9,8 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Module Ui
     Public ReadOnly Raiz As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Ui).Assembly.Location), "..", "..", "..", ".."))
+    ''' <summary>The folder that the web stand-in (stubs/web/start) serves.</summary>
+    Public Const Servidor As String = "/var/tmp/entrenador-web/www"
 
     ''' <summary>
     ''' Runs a test on its own UI thread: each thread has its own default form instances (My.Forms)
