@@ -49,6 +49,14 @@ Public Class Job05_Estudiar
                    Mensaje("OK", textos)
                    est.BtnNext.PerformClick()
                    Assert.Equal("llego a la última pregunta", textos.Last())
+                   ' Its only question unsaved, the personal bank is empty: no option redraws.
+                   Tema(est, 1)
+                   Llamar(est, "Pic_Guardado_Click", est.Pic_Guardado, EventArgs.Empty)
+                   Mensaje("OK", textos)
+                   Tema(est, 1)
+                   Assert.StartsWith("No hay preguntas en este banco", textos.Last())
+                   Assert.False(est.Chk_SoloRepCorrecta.Enabled)
+                   est.Cmb_FontSize.SelectedIndex = (est.Cmb_FontSize.SelectedIndex + 1) Mod est.Cmb_FontSize.Items.Count
                End Sub)
     End Sub
 
@@ -78,6 +86,11 @@ Public Class Job05_Estudiar
                    Mensaje("No", textos, True)
                    Llamar(est, "SaveHtml_Click", est.SaveHtml, EventArgs.Empty)
                    Assert.Contains("Manual párrafo uno", File.ReadAllText(html))
+                   ' A book with no developed rows: the grid's keys do nothing.
+                   Sql(DATOS_BD_ES, "UPDATE ME_001 SET RB = 0")
+                   est.Btn_Reglam.PerformClick()
+                   Assert.Contains("El reglamento no contiene bibliografía desarrollada.", textos)
+                   Llamar(est, "DGV_1_KeyDown", est.DGV_1, New KeyEventArgs(Keys.Down))
                    ' A book whose table is not in the file.
                    Sql(DATOS_BD_ES, "DROP TABLE ME_001")
                    est.Btn_Reglam.PerformClick()
@@ -90,15 +103,20 @@ Public Class Job05_Estudiar
         EnHilo(Sub()
                    Dim est = Estudiar("RRGG", "admin")
                    Tema(est, 1)
-                   Mensaje("OK", Nothing, True)
+                   Dim textos As New List(Of String)
+                   Mensaje("OK", textos, True)
+                   ' A question with no level still loads whole, and its book data is saved back.
+                   Sql(DATOS_BD_IR, "UPDATE Bco_RRGG SET Nivel = NULL WHERE Id = 1")
                    Al(Function(f) TypeOf f Is Frm_Editor_Preguntas, Sub(f)
                                                                         Dim ed = CType(f, Frm_Editor_Preguntas)
+                                                                        Assert.Equal("Reglamento uno", ed.Txt_TDesc.Text)
                                                                         Assert.Equal("Pregunta RRGG 1", ed.RTextE_Pregunta.Text)
                                                                         ed.RTextE_Pregunta.Text = "Pregunta cambiada"
                                                                         ed.BtnE_Grabar.PerformClick()
                                                                     End Sub)
                    est.Btn_Editor.PerformClick()
                    Assert.Equal("Pregunta cambiada", Escalar(DATOS_BD_IR, "SELECT Pregunta FROM Bco_RRGG WHERE Id = 1"))
+                   Assert.Equal("Reglamento uno", Escalar(DATOS_BD_IR, "SELECT TDesc FROM Bco_RRGG WHERE Id = 1"))
                    Assert.Contains("Pregunta cambiada", est.strBodyPrg.ToString())
 
                    Dim vistos As New List(Of String)
@@ -107,12 +125,16 @@ Public Class Job05_Estudiar
                                                                   vistos.Add(ed.Txt_Id_Parr.Text)
                                                                   ed.Btn_Siguiente.PerformClick()
                                                                   vistos.Add(ed.Txt_Id_Parr.Text)
+                                                                  ' Record 0 is out of range; the record shown stays the one saved.
+                                                                  ed.Txt_Ir_a.Text = "0"
+                                                                  ed.Btn_Ir_aRegistro.PerformClick()
                                                                   ed.Txt_Detalle.Text = "Detalle nuevo"
                                                                   ed.Btn_Grabar_Ref.PerformClick()
                                                                   ed.Close()
                                                               End Sub)
                    est.Btn_Editar_Reg.PerformClick()
                    Assert.Equal({"P1", "P2"}, vistos)
+                   Assert.Contains("el número esta fuera de rango", textos)
                    Assert.Equal("Detalle nuevo", Escalar(DATOS_BD_IR, "SELECT Detalle FROM RE_001 WHERE Id = 2"))
                End Sub)
     End Sub

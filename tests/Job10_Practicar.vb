@@ -36,6 +36,8 @@ Public Class Job10_Practicar
                    Llamar(p, "PreteclaCual", letra())
                    Assert.Equal({"Inténtalo de nuevo.", " Piensalo bien, no eres para esto."}, mensajes)
                    Assert.Equal({"1", "1"}, {p.LabCorrectas.Text, p.LabIncorrectas.Text})
+                   p.Chk_Incorrectas.Checked = True
+                   Assert.True(p.WB_Reporte.Visible)
                    ' Help window follows the subject.
                    p.Btn_Achica.PerformClick()
                    Dim ayuda = Application.OpenForms.OfType(Of Msj_Ayuda_Achica).Single()
@@ -52,6 +54,10 @@ Public Class Job10_Practicar
                    Assert.Contains("Incorrecta N° 1", reporte)
                    Assert.Contains("Intento N° 2", reporte)
                    Assert.False(p.Btn_SalirTest.Visible)
+                   ' In the next practice the report of the last one can still be hidden.
+                   Llamar(p, "Cmbo_Tema_SelectionChangeCommitted", p.Cmbo_Tema, EventArgs.Empty)
+                   p.Chk_Incorrectas.Checked = False
+                   Assert.False(p.WB_Reporte.Visible)
                End Sub)
     End Sub
 

@@ -60,6 +60,23 @@ Public Class Job11_Simulacion
                    ' T1 takes INGLÉS and ESPECIALIDAD: (2 x 3 + 0.5 x 5) / 10.
                    Assert.True(m.Pnl_NotaFinal.Visible)
                    Assert.Equal(0.85.ToString("N2"), m.Lb_NOTA_Final.Text)
+
+                   ' RRGG asks for more questions than the bank has: the exam takes the three there are.
+                   Dim textos As New List(Of String)
+                   Mensaje("OK", textos, True)
+                   CANTpregEXAMEN_RRGG = 5
+                   ex = Abrir(m, "Lb_Exam_RRGG")
+                   Assert.Equal("Pregunta 1 de 3", ex.Lb_NumPregunta.Text)
+                   Assert.Empty(textos)
+                   ex.Dispose()
+                   ' Without a zExam table no exam opens, and the menu stays.
+                   m.Show()
+                   Sql(DATOS_BD_IR, "DROP TABLE zExam")
+                   m.Chk_RRGG.Checked = False
+                   Llamar(m, "Lb_Exam_RRGG_Click", m, EventArgs.Empty)
+                   Assert.StartsWith("No se pudo preparar el examen", textos.Single())
+                   Assert.False(Application.OpenForms.OfType(Of Frm_Simular3_Examen).Any())
+                   Assert.True(m.Visible)
                End Sub)
     End Sub
 

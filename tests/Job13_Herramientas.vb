@@ -31,6 +31,16 @@ Public Class Job13_Herramientas
                    Assert.Equal(1024, New FileInfo(Path.Combine(dir, "Parche", "2010_AccessDbEngine_x64.exe")).Length)
                    Assert.Equal({"¿Desea Instalar el parche Ahora?"}, textos)
                    Assert.True(File.Exists(Path.Combine(dir, "Imagen", "ME_001_1.png")))
+                   ' A zip the server does not have: the error is shown and the images stay.
+                   LINK_IMAGEN_ZIP = "https://downloads.example/.a_Imagen_2026/Imagen_Nada.zip"
+                   Dim otra = Entrenador.My.MyProject.Forms.Frm_Herramientas
+                   AddHandler otra.Shown, Sub()
+                                              otra.Btn_DescargaImagenes.PerformClick()
+                                              otra.Close()
+                                          End Sub
+                   main.Btn_Configura.PerformClick()
+                   Assert.Contains("(404) Not Found", textos.Last())
+                   Assert.True(File.Exists(Path.Combine(dir, "Imagen", "ME_001_1.png")))
                End Sub)
     End Sub
 End Class

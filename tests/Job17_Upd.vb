@@ -49,4 +49,29 @@ Public Class Job17_Upd
                    End Sub)
         Next
     End Sub
+
+    <Fact>
+    Public Sub DescargaCortada_DejaElProgramaInstalado()
+        ' A server that closes the connection a tenth of the way through.
+        Dim servidor As New Net.HttpListener()
+        servidor.Prefixes.Add("http://127.0.0.1:18766/")
+        servidor.Start()
+        Dim hilo As New Threading.Thread(Sub()
+                                             Dim c = servidor.GetContext()
+                                             c.Response.ContentLength64 = 100000
+                                             c.Response.OutputStream.Write(New Byte(9999) {}, 0, 10000)
+                                             c.Response.Abort()
+                                         End Sub) With {.IsBackground = True}
+        hilo.Start()
+        Dim dir = Carpeta()
+        Dim instalado = Path.Combine(dir, "E_x64.exe")
+        File.WriteAllText(instalado, "programa instalado")
+        Dim fallo As Exception = Nothing
+        Using gestor As New Global.Upd.UpdateManager("http://127.0.0.1:18766/", "", "version.txt")
+            gestor.DownloadSpecificFileAsync(instalado, "http://127.0.0.1:18766/E_x64.exe", Nothing, Nothing, Sub(ex) fallo = ex, Threading.CancellationToken.None).Wait()
+        End Using
+        servidor.Stop()
+        Assert.NotNull(fallo)
+        Assert.Equal("programa instalado", File.ReadAllText(instalado))
+    End Sub
 End Class

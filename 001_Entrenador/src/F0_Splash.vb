@@ -18,6 +18,7 @@ Public Class F0_Splash
             If (Process.GetProcessesByName(processName).Length > 1) Then
                 MsgBox("El Programa ya está en ejecución, minimice las ventanas.", MsgBoxStyle.OkOnly, "Entrenador")
                 Application.Exit()
+                Exit Sub
             End If
 
             ' Verificar que exista el archivo INI

@@ -334,8 +334,9 @@ Public Class F1_Acceso
             Using d As New Frm_Descarga() : d.ShowDialog() : End Using
         End If
         ' Extraction happens only when the zip was missing and has just been downloaded. An
-        ' existing zip is never extracted again. If the download left no zip, OpenRead fails and
-        ' the error message below is shown.
+        ' existing zip is never extracted again, so one whose extraction failed or was cancelled
+        ' is deleted, and the next start downloads it again. If the download left no zip, OpenRead
+        ' fails and the error message below is shown.
         If Not File.Exists(ModVarGen.ZIP_IMAGEN) Then
             ' Descarga el archivo .zip de imágenes
             ModVarGen.FILE_DOWNLOAD = 7
@@ -351,6 +352,8 @@ Public Class F1_Acceso
                 ' pumps messages. ShowDialog returns when the user closes the dialog or when the
                 ' task closes it.
                 Dim extractTask = ExtraerZipConProgresoAsync(ModVarGen.ZIP_IMAGEN, ModVarGen.CARPETA_IMAGEN, progressHandler, cts.Token, ventanaProgreso)
+                ' A task that fails closes the dialog from the UI thread, once its loop runs.
+                extractTask.ContinueWith(Sub(t) ventanaProgreso.Close(), CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
                 ventanaProgreso.ShowDialog()
                 ' Cancellation is requested only after the dialog has closed, and the loop checks
                 ' the token once per entry. Files already extracted stay on disk.
@@ -358,8 +361,10 @@ Public Class F1_Acceso
                 Try
                     Await extractTask
                 Catch ex As OperationCanceledException
+                    File.Delete(ModVarGen.ZIP_IMAGEN)
                     MessageBox.Show("Extracción cancelada por el usuario.", "Cancelado", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch ex As Exception
+                    File.Delete(ModVarGen.ZIP_IMAGEN)
                     MessageBox.Show($"Error al extraer el archivo: {ex.Message}", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
                     If Not ventanaProgreso Is Nothing AndAlso Not ventanaProgreso.IsDisposed Then ventanaProgreso.Close()

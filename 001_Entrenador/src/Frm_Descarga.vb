@@ -24,7 +24,13 @@ Public Class Frm_Descarga
     Public Function HaveInternetConnection() As Boolean
 
         Dim Conecta As Boolean = False
-        If My.Computer.Network.Ping("www.google.com") Then
+        Dim responde As Boolean = False
+        ' Without a network or DNS the ping throws instead of answering False.
+        Try
+            responde = My.Computer.Network.Ping("www.google.com")
+        Catch ex As Exception
+        End Try
+        If responde Then
 
             Try
                 Dim client As New WebClient
@@ -113,7 +119,8 @@ Public Class Frm_Descarga
         Dim bytesIn As Double = Double.Parse(e.BytesReceived.ToString())
         Dim totalBytes As Double = Double.Parse(e.TotalBytesToReceive.ToString())
         Dim percentage As Double = bytesIn / totalBytes * 100
-        ProgressBar1.Value = Integer.Parse(Math.Truncate(percentage).ToString())
+        ' A server that sends no length gives a total of -1; the bar then waits for one.
+        If totalBytes > 0 Then ProgressBar1.Value = Integer.Parse(Math.Truncate(percentage).ToString())
         Lb_bytesIn.Text = String.Format("{0} MB's / {1} MB's", (e.BytesReceived / 1024D / 1024D).ToString("0.00"), (e.TotalBytesToReceive / 1024D / 1024D).ToString("0.00"))
         Lb_percentage.Text = e.ProgressPercentage.ToString() & "%"
     End Sub
@@ -121,11 +128,14 @@ Public Class Frm_Descarga
     Private Sub Client_DownloadCompleted(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
 
 
-        If Lb_percentage.Text = "100%" Then
+        If e.Error Is Nothing Then
 
             UPDATE_DB = True
             CerrarDialogo(Me)
 
+        Else
+            MessageBox.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'MANJEO DE ERRORES
+            CerrarDialogo(Me)
         End If
     End Sub
 

@@ -85,9 +85,8 @@ Public Class Frm_Editor_Preguntas
                         End Select
                         RTextE_Ref_Traduccion.Text = Read_Reg.Item(10).ToString
                         Txt_Imagen.Text = Read_Reg.Item(11).ToString
-                        ' An empty or non-numeric Nivel throws here, and the fields below are then
-                        ' left unloaded.
-                        nuevoNivelPreg = CInt(Read_Reg.Item(12).ToString)
+                        ' An empty or non-numeric Nivel reads as 0, so the fields below still load.
+                        nuevoNivelPreg = CInt(Val(Read_Reg.Item(12).ToString))
                         ' Setting Checked raises CheckedChanged only when the state changes, which
                         ' sets nuevoNivelPreg to 1 or 0. A stored value such as 2 leaves the box
                         ' unchecked and is kept as loaded.
@@ -212,6 +211,8 @@ Public Class Frm_Editor_Preguntas
             MsgBox("La Pregunta se actualizó correctamente")
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conBD.Close()
         End Try
     End Sub
 
@@ -222,7 +223,8 @@ Public Class Frm_Editor_Preguntas
 
     Private Sub Btn_Cancelar_Click(sender As Object, e As EventArgs) Handles Btn_Cancelar.Click
         ' With ControlBox off, this button and Actualizar are the only ways out, and nothing is
-        ' saved here.
+        ' saved here. The connection that Load opened is closed.
+        Data_conx.Close() : Data_conIRx.Close()
         CerrarDialogo(Me)
     End Sub
 

@@ -168,8 +168,9 @@ Public Class Frm_Editor_Reg
     ''' </summary>
     Private Sub Btn_Ir_aRegistro_Click(sender As Object, e As EventArgs) Handles Btn_Ir_aRegistro.Click
         If Txt_Ir_a.TextLength > 0 Then
-            ' The text is compared as a number. KeyPress lets only digits and control keys in.
-            If Txt_Ir_a.Text <= Totalreg Then
+            ' The text is compared as a number from 1 to Totalreg. KeyPress lets only digits and
+            ' control keys in, but pasted text can be anything.
+            If IsNumeric(Txt_Ir_a.Text) AndAlso Txt_Ir_a.Text >= 1 AndAlso Txt_Ir_a.Text <= Totalreg Then
                 ID_REG = Txt_Ir_a.Text
                 CargarDatos_Ref(ID_REG)
                 Txt_Ir_a.SelectAll()

@@ -228,6 +228,10 @@ Public Class Frm_Estudiar
 
         Else
             MessageBox.Show("No hay preguntas en este banco," + Chr(13) + "Puede agregarlas Practicando o en la sección Estudiar", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' The list is empty now, so nothing may redraw a question from it.
+            Gpo_Opciones.Enabled = False
+            Lb_total_preguntas.Text = "0"
+            DesactivaPanelInferior()
 
         End If
     End Sub
@@ -332,10 +336,10 @@ Public Class Frm_Estudiar
 
 #Region "CARGA PREGUNTAS Y MODIFICA PLANTILLA"
     Public Sub CargarPreguntas(idPreg As String)
+        Dim Prs_Datos As OleDbDataReader = Nothing
         Try
             Dim stri_Body As String
             Dim stri_REF As String
-            Dim Prs_Datos As OleDbDataReader
             Dim jj As Integer
             Dim FONT_SIZE_PREG As String = ""
             ' The translation or reference pane uses one point less than the question, so a font
@@ -469,8 +473,9 @@ Public Class Frm_Estudiar
                     End If
                 End If
                 ' Nivel 1 marks a question saved to the personal bank. nuevoNivelPreg is reset to
-                ' match, so ActualizaNivelPRegunta writes only after the toggle changes it.
-                NIVELPREG = CInt(Prs_Datos.Item(12).ToString)
+                ' match, so ActualizaNivelPRegunta writes only after the toggle changes it. An empty
+                ' Nivel reads as 0.
+                NIVELPREG = CInt(Val(Prs_Datos.Item(12).ToString))
                 nuevoNivelPreg = NIVELPREG
                 If NIVELPREG = 1 Then
                     Pic_Guardado.Visible = True
@@ -491,6 +496,8 @@ Public Class Frm_Estudiar
             End If
         Catch ex As Exception
             MsgBox(ex.Message + " CargaPreguntas")
+        Finally
+            If Prs_Datos IsNot Nothing Then Prs_Datos.Close()
         End Try
 
         ' These counters run even when the load above failed. Value NUMAct + 1 stays within 1 to
@@ -612,6 +619,7 @@ Public Class Frm_Estudiar
 
                 referencia = Capis
             End If
+            Prs_Datos.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message + " Get_Ref_From_CodTitulo")
@@ -783,6 +791,8 @@ Public Class Frm_Estudiar
     ''' header is shown.
     ''' </summary>
     Private Sub DGV_1_KeyDown(sender As Object, e As KeyEventArgs) Handles DGV_1.KeyDown
+        ' A book with no developed rows leaves the grid without a current row.
+        If DGV_1.CurrentRow Is Nothing Then Exit Sub
         Select Case e.KeyCode
             Case Keys.Up         ' Registro anterior
                 CargarDatosRegistro(DGV_1.CurrentRow.Index - 1)

@@ -104,7 +104,7 @@ Partial Class Frm_FechaExamen
         Me.Lbl_estado.Name = "Lbl_estado"
         Me.Lbl_estado.Size = New System.Drawing.Size(57, 16)
         Me.Lbl_estado.TabIndex = 30
-        Me.Lbl_estado.Text = "Activado"
+        Me.Lbl_estado.Text = "Desactivado"
         '
         'Frm_FechaExamen
         '

@@ -49,10 +49,10 @@ Public Class Frm_FechaExamen
     End Sub
 
     ''' <summary>
-    ''' Saves on every close, changed or not.
+    ''' Saves on every close, changed or not, and says so when nothing was saved.
     ''' </summary>
     Private Sub Frm_FechaExamen_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        GrabarOpciones(DATOS_BD_IR)
+        If GrabarOpciones(DATOS_BD_IR) < 1 Then MsgBox("No se pudo guardar la fecha del examen", MsgBoxStyle.Exclamation)
         '  el cambio lo hace en la base activa
     End Sub
 End Class

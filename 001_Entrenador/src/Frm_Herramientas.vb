@@ -70,6 +70,8 @@ Public Class Frm_Herramientas
         ModVarGen.FILE_DOWNLOAD = 7 'Le paso ImagenesRRGG.zip en el Arreglo Array de descargas del modulo de Descarga
 
         Using d As New Frm_Descarga() : d.ShowDialog() : End Using
+        ' A failed download has shown its error; the images on disk stay as they are.
+        If Not UPDATE_DB Then Exit Sub
 
         'borro la carpeta de imagenes si existe:
         If IO.Directory.Exists(CARPETA_IMAGEN) Then

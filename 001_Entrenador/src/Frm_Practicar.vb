@@ -409,6 +409,9 @@ Public Class Frm_Practicar
 
         Catch ex As Exception
             MsgBox(ex.Message & " LLenaStrPreguntasPracticar")
+            ' No list was read, so no earlier list may stand for it.
+            LISTA_IDS_PREGUNTAS.Clear()
+            TOTALPreg = 0
         End Try
     End Sub
 
@@ -557,8 +560,8 @@ Public Class Frm_Practicar
                 Lb_P_Asignatura.Text = ASIGNATURA_eligida
                 Lb_P_Subtema.Text = SUBTEMA_elegido
                 ' NIVELPREG is captured before the correct-answer dialog opens. A change to it in
-                ' that dialog is what triggers the Nivel update.
-                NIVELPREG = myReader(12).ToString
+                ' that dialog is what triggers the Nivel update. An empty Nivel reads as 0.
+                NIVELPREG = Val(myReader(12).ToString)
 
                 strBuilder.Append(strBodyPrg)
                 strBuilder.Append("</body>")
@@ -695,6 +698,7 @@ Public Class Frm_Practicar
                 End If
                 _ref &= myReader(5).ToString & vbCrLf & myReader(6).ToString
             End If
+            myReader.Close()
         Catch ex As Exception
             _ref = ""
         End Try
@@ -1077,10 +1081,10 @@ Public Class Frm_Practicar
 
     ''' <summary>
     ''' The report is not closed until TerminarTest, so the closing tags are added only for this
-    ''' view.
+    ''' view. It can be hidden whatever the counter, which a finished test sets back to zero.
     ''' </summary>
     Private Sub Chk_Incorrectas_CheckedChanged(sender As Object, e As EventArgs) Handles Chk_Incorrectas.CheckedChanged
-        If incorrectas > 0 Then
+        If incorrectas > 0 OrElse Not Chk_Incorrectas.Checked Then
             If Chk_Incorrectas.Checked Then
                 WB_Reporte.DocumentText = RTextBoxReporte.Text & "</body></html>"
                 WB_Reporte.Visible = True

@@ -26,6 +26,7 @@ Public Class Frm_Simular1_Login
             Me.Txt_Contraseña.Select()
             Me.Txt_Contraseña.Text = e.KeyChar
             Me.Txt_Contraseña.Select(Me.Txt_Contraseña.Text.Length, 0)
+            e.Handled = True
         End If
     End Sub
     Private Sub Txt_Contraseña_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Contraseña.KeyPress
@@ -64,6 +65,7 @@ Public Class Frm_Simular1_Login
             Me.Txt_Usuario.Select()
             Me.Txt_Usuario.Text = e.KeyChar
             Me.Txt_Usuario.Select(Me.Txt_Usuario.Text.Length, 0)
+            e.Handled = True
         End If
     End Sub
     Private Sub Txt_Usuario_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Usuario.KeyPress

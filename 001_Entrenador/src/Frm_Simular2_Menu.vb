@@ -102,9 +102,8 @@ Public Class Frm_Simular2_Menu
             ASIGNATURA_eligida = EXAMEN_1
             'asigna a la variable CANTpregEXAMEN
             CANTpregEXAMEN = CANTpregEXAMEN_INGLES
-            ' PreparaExamen catches its own errors, so the exam form is still shown when zExam
-            ' could not be filled.
-            PreparaExamen()
+            ' PreparaExamen catches its own errors and says whether zExam was filled.
+            If Not PreparaExamen() Then Exit Sub
             'mostrar formulario
             Frm_Simular3_Examen.Show()
             'borra el formulario activo
@@ -130,7 +129,7 @@ Public Class Frm_Simular2_Menu
             ASIGNATURA_eligida = EXAMEN_3
             'asigna a la variable CANTpregEXAMEN
             CANTpregEXAMEN = CANTpregEXAMEN_TECNICA_ESPECIALIDAD
-            PreparaExamen()
+            If Not PreparaExamen() Then Exit Sub
             'mostrar formulario
             Frm_Simular3_Examen.Show()
             'borra el formulario activo
@@ -156,7 +155,7 @@ Public Class Frm_Simular2_Menu
             ASIGNATURA_eligida = EXAMEN_2
             'asigna a la variable CANTpregEXAMEN
             CANTpregEXAMEN = CANTpregEXAMEN_RRGG
-            PreparaExamen()
+            If Not PreparaExamen() Then Exit Sub
             'mostrar formulario
             Frm_Simular3_Examen.Show()
             'borra el formulario activo
@@ -176,7 +175,7 @@ Public Class Frm_Simular2_Menu
         Lb_Exam_RRGG.Font = New Font(Lb_Exam_RRGG.Font, FontStyle.Regular)
     End Sub
 
-    Private Sub PreparaExamen()
+    Private Function PreparaExamen() As Boolean
         Try
             Lb_Msj_CreandoExamen.Visible = True
             Lb_Msj_CreandoExamen.Text = "Preparando examen..."
@@ -199,13 +198,15 @@ Public Class Frm_Simular2_Menu
 
             ' --- Crea el examen
             CreaBcoExamen()
+            Return True
 
         Catch ex As Exception
             MsgBox($"No se pudo preparar el examen: {ex.Message}", MsgBoxStyle.Critical)
+            Return False
         Finally
             Lb_Msj_CreandoExamen.Visible = False
         End Try
-    End Sub
+    End Function
 
     Private Sub LLenaStrPregExam()
         ' 1. Construir SQL dinámico
@@ -263,10 +264,9 @@ Public Class Frm_Simular2_Menu
                 cnReadDB01.Open()
                 cnWrite_ZExam.Open()
                 Try
-                    ' LISTA_IDS_PREGUNTAS must hold at least CANTpregEXAMEN Ids. If the bank
-                    ' returns fewer rows, the index J - 1 throws, and the Catch below shows it and
-                    ' rethrows to the caller.
-                    For J As Integer = 1 To CANTpregEXAMEN
+                    ' LISTA_IDS_PREGUNTAS holds at most CANTpregEXAMEN Ids (SELECT TOP). A bank
+                    ' with fewer questions gives a shorter exam.
+                    For J As Integer = 1 To LISTA_IDS_PREGUNTAS.Count
                         ' --- [1ro]Genera el vector de numeros aleatorios para cambiar el orden de las alternativas
                         GenAlterRand(5)
                         ' --- [1ro]Actualiza el ID de la pregunta en ID_PREG_Act_TABLA

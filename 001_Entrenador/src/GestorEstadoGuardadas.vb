@@ -275,6 +275,7 @@ Public NotInheritable Class GestorEstadoGuardadas
 
         Catch ex As Exception
             Debug.WriteLine($"Error actualizando {tabla}: {ex.Message}")
+            MessageBox.Show($"No se restauraron las guardadas de {tabla}:{vbCrLf}{ex.Message}", "Advertencia", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return 0
         End Try
     End Function

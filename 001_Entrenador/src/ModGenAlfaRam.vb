@@ -28,9 +28,9 @@ Module ModGenAlfaRam
         ' Paso 4: Asigna la lista barajada a la variable global
         LISTAposicionALEATORIA = tempList
 
-        ' The shared generator is replaced after every shuffle, so its next users get a new
-        ' TickCount seed.
-        ModVarGen.rndGenerator = New Random(Environment.TickCount)
+        ' The shared generator is replaced after every shuffle with a seed from a new Guid, which
+        ' differs even between shuffles in the same clock tick.
+        ModVarGen.rndGenerator = New Random(Guid.NewGuid().GetHashCode())
     End Sub
     ''' <summary>
     ''' Same shuffle for answer options, but seeded per call from a new Guid, apart from the shared

@@ -9,19 +9,20 @@ Module modConnection
     Public Sub CargaFechaExamen()
         Try
             ' Ahora busco la fecha del próximo examen
-            Dim myCo3 As OleDbConnection = New OleDbConnection(ModVarGen.CONSTRING + ModVarGen.DATOS_BD_IR + ModVarGen.JETOLE + ModVarGen.PwdKey)
-            Dim mycm3 As OleDbCommand = New OleDbCommand
-            myCo3.Open()
-            mycm3 = New OleDbCommand("SELECT * FROM T_Examen_Datos WHERE " + "Id_Examen_Datos = " & 1 & "", myCo3)
-            Dim dr3 As OleDbDataReader = mycm3.ExecuteReader()
-            If dr3.HasRows Then
-                dr3.Read()
-                ' busco la fecha del próximo examen
-                ModVarGen.FECHA_EXAMEN = dr3(1).ToString
-                ' pongo el contador para arrancar a visualizar el contador de cuenta regresiva
-                ModVarGen.CUENTAREGRESIVA_VER = CInt(dr3(2).ToString)
-            End If
-            myCo3.Close()
+            Using myCo3 As OleDbConnection = New OleDbConnection(ModVarGen.CONSTRING + ModVarGen.DATOS_BD_IR + ModVarGen.JETOLE + ModVarGen.PwdKey)
+                Dim mycm3 As OleDbCommand = New OleDbCommand
+                myCo3.Open()
+                mycm3 = New OleDbCommand("SELECT * FROM T_Examen_Datos WHERE " + "Id_Examen_Datos = " & 1 & "", myCo3)
+                Dim dr3 As OleDbDataReader = mycm3.ExecuteReader()
+                If dr3.HasRows Then
+                    dr3.Read()
+                    ' busco la fecha del próximo examen
+                    ModVarGen.FECHA_EXAMEN = dr3(1).ToString
+                    ' pongo el contador para arrancar a visualizar el contador de cuenta regresiva
+                    ModVarGen.CUENTAREGRESIVA_VER = CInt(dr3(2).ToString)
+                End If
+                myCo3.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & "CargaFechaExamen - x64" & vbCrLf & "Descargue el parche que está en Menú Principal/Botón Parche ")
         End Try

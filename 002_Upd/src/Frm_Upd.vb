@@ -21,6 +21,8 @@ Public Class Frm_Upd
             If Not hasInternet Then Throw New WebException("No hay conexión a Internet disponible")
 
             Lb_Mensajes.Text = "Descargando archivos para todas las arquitecturas..."
+            ' The downloads can be cancelled while they run.
+            Btn_Cancelar.Enabled = True
             Await DownloadBothFilesAsync()
 
         Catch ex As OperationCanceledException
@@ -43,7 +45,7 @@ Public Class Frm_Upd
             $"{WEB_PAG}{WEB_ACTUALIZAR}E_x86.exe",
             AddressOf OnProgressChanged,
             Sub() Debug.WriteLine("E_x86.exe descargado"),
-            Sub(ex) Debug.WriteLine($"Error en E_x86.exe: {ex.Message}"),
+            Sub(ex) Throw New IOException($"Error en E_x86.exe: {ex.Message}", ex),
             _cancellationTokenSource.Token)
 
             ' --- DESCARGA DE E_x64.exe ---
@@ -53,7 +55,7 @@ Public Class Frm_Upd
             $"{WEB_PAG}{WEB_ACTUALIZAR}E_x64.exe",
             AddressOf OnProgressChanged,
             Sub() Debug.WriteLine("E_x64.exe descargado"),
-            Sub(ex) Debug.WriteLine($"Error en E_x64.exe: {ex.Message}"),
+            Sub(ex) Throw New IOException($"Error en E_x64.exe: {ex.Message}", ex),
             _cancellationTokenSource.Token)
 
             ' Ambas descargas completadas. Finalizar y lanzar.

@@ -143,8 +143,9 @@ Public Class UpdateManager
                 ' Definindo o tempo limite para a solicitação
                 cancellationTokenSource.CancelAfter(TimeSpan.FromSeconds(10)) ' Tempo limite de 10 segundos
                 ' Tentamos nos comunicar com o servidor assincronamente
-                Dim response = Await _httpClient.GetAsync(_webPage, HttpCompletionOption.ResponseHeadersRead, cancellationTokenSource.Token)
-                Return response.IsSuccessStatusCode ' Retorna True se a resposta for bem-sucedida
+                Using response = Await _httpClient.GetAsync(_webPage, HttpCompletionOption.ResponseHeadersRead, cancellationTokenSource.Token)
+                    Return response.IsSuccessStatusCode ' Retorna True se a resposta for bem-sucedida
+                End Using
             End Using
         Catch
             Return False ' Qualquer erro ou exceção significa falha na conexão
@@ -167,7 +168,9 @@ Public Class UpdateManager
 
                 ' Acesso assíncrono ao stream e ao arquivo local
                 Using stream = Await response.Content.ReadAsStreamAsync()
-                    Using fileStream = File.Open(localPath, FileMode.Create, FileAccess.Write, FileShare.None)
+                    ' Written beside the target and moved over it once whole, so a failed download
+                    ' leaves the installed file as it was.
+                    Using fileStream = File.Open(localPath & ".part", FileMode.Create, FileAccess.Write, FileShare.None)
                         Dim buffer(8191) As Byte
                         Dim totalBytesRead As Long = 0
                         Dim bytesRead As Integer
@@ -188,12 +191,14 @@ Public Class UpdateManager
                     End Using
                 End Using
             End Using
+            If File.Exists(localPath) Then File.Delete(localPath)
+            File.Move(localPath & ".part", localPath)
 
             onCompleted?.Invoke()
         Catch ex As Exception
             ' Em caso de exceção, exclui o arquivo temporário e dispara o callback onError
             Try
-                If File.Exists(localPath) Then File.Delete(localPath)
+                If File.Exists(localPath & ".part") Then File.Delete(localPath & ".part")
             Catch
             End Try
 
@@ -231,7 +236,7 @@ Public Class UpdateManager
                 Dim totalBytes = response.Content.Headers.ContentLength.GetValueOrDefault()
 
                 Using stream = Await response.Content.ReadAsStreamAsync()
-                    Using fileStream = File.Open(_localFilePath, FileMode.Create, FileAccess.Write, FileShare.None)
+                    Using fileStream = File.Open(_localFilePath & ".part", FileMode.Create, FileAccess.Write, FileShare.None)
                         Dim buffer(8191) As Byte
                         Dim totalBytesRead As Long = 0
                         Dim bytesRead As Integer
@@ -250,11 +255,13 @@ Public Class UpdateManager
                     End Using
                 End Using
             End Using
+            If File.Exists(_localFilePath) Then File.Delete(_localFilePath)
+            File.Move(_localFilePath & ".part", _localFilePath)
 
             onCompleted?.Invoke()
         Catch ex As Exception
             Try
-                If File.Exists(_localFilePath) Then File.Delete(_localFilePath)
+                If File.Exists(_localFilePath & ".part") Then File.Delete(_localFilePath & ".part")
             Catch
             End Try
             onError?.Invoke(ex)
