@@ -1052,7 +1052,7 @@ Public Class Frm_Estudiar
     Private Sub Btn_Ir_aPregunta_Click(sender As Object, e As EventArgs) Handles Btn_Ir_aPregunta.Click
         Call ActualizaNivelPRegunta()
         If Txt_Ir_a.TextLength > 0 Then
-            If CDbl(Txt_Ir_a.Text) <= TOTALPreg AndAlso CDbl(Txt_Ir_a.Text) >= 1 Then
+            If IsNumeric(Txt_Ir_a.Text) AndAlso CDbl(Txt_Ir_a.Text) <= TOTALPreg AndAlso CDbl(Txt_Ir_a.Text) >= 1 Then
                 NUMAct = CInt(Txt_Ir_a.Text) - 1
                 ID_PREG_Act_TABLA = CInt(LISTA_IDS_PREGUNTAS(NUMAct))
                 CargarPreguntas(CStr(ID_PREG_Act_TABLA))
@@ -1065,8 +1065,8 @@ Public Class Frm_Estudiar
         End If
     End Sub
     Private Sub Txt_Ir_a_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Ir_a.KeyPress
-        ' Only digits and control keys get through, so the CDbl and CInt below see digits or an
-        ' empty box.
+        ' Only typed digits and control keys get through; pasted text is checked with IsNumeric
+        ' before the CDbl and CInt above.
         e.Handled = Not IsNumeric(e.KeyChar) And Not Char.IsControl(e.KeyChar)
     End Sub
     Private Sub Txt_Ir_a_MouseDown(sender As Object, e As MouseEventArgs) Handles Txt_Ir_a.MouseDown

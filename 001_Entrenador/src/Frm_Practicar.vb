@@ -433,6 +433,7 @@ Public Class Frm_Practicar
     ''' and re-runs GenAlterRand, so any option change that reloads the question also does both.
     ''' </summary>
     Public Sub CargarPreguntasPracticar(idPreg As String)
+        Dim myReader As OleDb.OleDbDataReader = Nothing
         Try
             Dim StrP_Preg As String = ""
             Dim StrParrRef As String
@@ -448,7 +449,7 @@ Public Class Frm_Practicar
             ' 13 and 14 code and detail, 19 number. The column order of every Bco_ table must stay
             ' the same.
             Data_com = New OleDb.OleDbCommand("Select * from Bco_" & ASIGNATURA_eligida & " where Id =" & idPreg & "", ObtenerConexionPorAsignatura)
-            Dim myReader As OleDb.OleDbDataReader = Data_com.ExecuteReader()
+            myReader = Data_com.ExecuteReader()
             strBuilder.Clear()
             strBodyPrg.Clear()
             strB_RTrad.Clear()
@@ -574,6 +575,8 @@ Public Class Frm_Practicar
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If myReader IsNot Nothing Then myReader.Close()
         End Try
         ' These lines run even after an error above. With 10 questions and NUMAct 0, it shows 1
         ' with 9 remaining. RefreshPregPracticar keeps NUMAct below the list count, so the
