@@ -131,12 +131,11 @@ Public Class Frm_Descarga
         If e.Error Is Nothing Then
 
             UPDATE_DB = True
-            CerrarDialogo(Me)
 
         Else
             MessageBox.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'MANJEO DE ERRORES
-            CerrarDialogo(Me)
         End If
+        CerrarDialogo(Me)
     End Sub
 
     Public Sub ChequeaInternet()

@@ -206,7 +206,6 @@ Public Class Frm_Editor_Preguntas
                 .AddWithValue("@Id", idPreg)
             End With
             Rs_U_Pregunta.ExecuteNonQuery()
-            conBD.Close()
 
             MsgBox("La Pregunta se actualizó correctamente")
         Catch ex As Exception

@@ -492,7 +492,6 @@ Public Class Frm_Estudiar
                 strBuilder.Append("</html>")
 
                 WebBrowser1.DocumentText = strBuilder.ToString()
-                Prs_Datos.Close()
             End If
         Catch ex As Exception
             MsgBox(ex.Message + " CargaPreguntas")

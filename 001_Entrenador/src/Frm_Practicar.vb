@@ -570,8 +570,6 @@ Public Class Frm_Practicar
                 ' RTextBoxRef_Traduccion holds HTML, which the correct-answer dialog shows in its
                 ' browser.
                 WebBrowser1.DocumentText = strBuilder.ToString
-
-                myReader.Close()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
