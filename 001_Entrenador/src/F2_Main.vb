@@ -162,7 +162,7 @@ Public Class F2_Main
     End Sub
 
 
-    Private Sub Rbtn_Banco_CheckedChanged(sender As Object, e As EventArgs) Handles Rbtn_Banco_Jeduce.CheckedChanged
+    Private Sub Rbtn_Banco_Jeduce_CheckedChanged(sender As Object, e As EventArgs) Handles Rbtn_Banco_Jeduce.CheckedChanged
         TPREG_elegida = "1"
     End Sub
 

@@ -8,7 +8,7 @@ Public Class Frm_Editor_Preguntas
     Dim nuevoNivelPreg As Integer
 
     '***************************EDITAR PREGUNTA
-    Private Sub Frm_Adm_Editor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_Editor_Preguntas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         RTextE_Pregunta.SelectionFont = New Font("Segoe UI", 11, FontStyle.Regular)
         RTextE_Pregunta.ForeColor = Color.FromArgb(47, 100, 115)
         RTextE_Pregunta.Clear()

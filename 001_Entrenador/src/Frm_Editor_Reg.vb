@@ -14,7 +14,7 @@ Public Class Frm_Editor_Reg
     Public REG_UPDATE As Boolean
     Public Totalreg As Integer
 
-    Private Sub Frm_Adm_Editar_Ref_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_Editor_Reg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ID_REG = 1
         PARR_UPDATE = False
         LimpiarDatos_RegRef()
@@ -226,7 +226,7 @@ Public Class Frm_Editor_Reg
         Clipboard.SetText("                ")
     End Sub
 
-    Private Sub Frm_Editor_Reglamento_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Frm_Editor_Reg_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         CerrarDialogo(Me)
     End Sub
 

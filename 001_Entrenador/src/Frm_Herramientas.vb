@@ -2,7 +2,7 @@ Imports System.IO.Compression
 
 Public Class Frm_Herramientas
 
-    Private Sub Frm_Adm_Herramientas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_Herramientas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Lb_MsjOLEDB.Text = "Descarga y luego instala el Driver que repara el Error:" & vbNewLine & "      El proveedor ""Microsoft.ACE.OLEDB.12.0""" & vbNewLine & "        no está registrado en el equipo local"
 
@@ -51,7 +51,7 @@ Public Class Frm_Herramientas
 
     End Sub
 
-    Private Sub Frm_Adm_Herramientas_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Frm_Herramientas_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         'Libera el formulario
         CerrarDialogo(Me)

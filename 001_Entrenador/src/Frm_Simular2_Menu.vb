@@ -22,7 +22,7 @@ Public Class Frm_Simular2_Menu
     obs As String = ""
 
 
-    Private Sub Frm3_Simular_2_Menu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_Simular2_Menu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'llena info Lb_Identificacion.Text
         Lb_Identificacion.Text = DBGRADO & " " & APELLIDOS_NOMBRES

@@ -71,7 +71,7 @@ Public Class Frm_ZAbreviaturas
 
 
     ' Evento DataBindingComplete para aplicar estilos una vez que los datos se hayan cargado
-    Private Sub DataGridView1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgvAbreviaturas.DataBindingComplete
+    Private Sub dgvAbreviaturas_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgvAbreviaturas.DataBindingComplete
         AplicarEstilosDataGridView()
     End Sub
 
