@@ -242,31 +242,31 @@ Public Class Frm_Estudiar
     ''' </summary>
     Private Sub LLenaStrPreguntas(asig As String, temas As String, subTema As String)
         Try
-            Dim popiedades As String = ""
+            Dim sqlQuery As String = ""
             Dim TotalRow As Integer = 0
 
             If RB_Principal.Checked = True Then
                 If TPREG_elegida = "3" Then
                     Select Case temas
                         Case "Todas"
-                            popiedades = "Select Id FROM " & asig & " ORDER BY Id ASC"
+                            sqlQuery = "Select Id FROM " & asig & " ORDER BY Id ASC"
                         Case Else
-                            popiedades = "Select Id FROM " & asig & " WHERE Id_Libro =" & temas & " ORDER BY Id ASC"
+                            sqlQuery = "Select Id FROM " & asig & " WHERE Id_Libro =" & temas & " ORDER BY Id ASC"
                     End Select
                 Else
                     If subTema = "" Then
                         Select Case temas
                             Case "Todas"
-                                popiedades = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & "  ORDER BY Id ASC"
+                                sqlQuery = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & "  ORDER BY Id ASC"
                             Case Else
-                                popiedades = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " ORDER BY Id ASC"
+                                sqlQuery = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " ORDER BY Id ASC"
                         End Select
                     Else
                         Select Case subTema
                             Case "Todas"
-                                popiedades = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " ORDER BY Id ASC"
+                                sqlQuery = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " ORDER BY Id ASC"
                             Case Else
-                                popiedades = "SELECT Id FROM " & asig & " WHERE Id_Tpreg = " & TPREG_elegida & " AND Id_Libro = " & temas & " AND Cap = ? ORDER BY Id ASC"
+                                sqlQuery = "SELECT Id FROM " & asig & " WHERE Id_Tpreg = " & TPREG_elegida & " AND Id_Libro = " & temas & " AND Cap = ? ORDER BY Id ASC"
                         End Select
 
                     End If
@@ -276,24 +276,24 @@ Public Class Frm_Estudiar
                 If TPREG_elegida = "3" Then
                     Select Case temas
                         Case "Todas"
-                            popiedades = "Select Id FROM " & asig & " WHERE Nivel =" & CStr(1) & " ORDER BY Id ASC"
+                            sqlQuery = "Select Id FROM " & asig & " WHERE Nivel =1 ORDER BY Id ASC"
                         Case Else
-                            popiedades = "Select Id FROM " & asig & " WHERE Id_Libro =" & temas & " AND Nivel =" & CStr(1) & " ORDER BY Id ASC"
+                            sqlQuery = "Select Id FROM " & asig & " WHERE Id_Libro =" & temas & " AND Nivel =1 ORDER BY Id ASC"
                     End Select
                 Else
                     If subTema = "" Then
                         Select Case temas
                             Case "Todas"
-                                popiedades = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Nivel =" & CStr(1) & " ORDER BY Id ASC"
+                                sqlQuery = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Nivel =1 ORDER BY Id ASC"
                             Case Else
-                                popiedades = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " AND Nivel =" & CStr(1) & " ORDER BY Id ASC"
+                                sqlQuery = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " AND Nivel =1 ORDER BY Id ASC"
                         End Select
                     Else
                         Select Case subTema
                             Case "Todas"
-                                popiedades = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =" & CStr(1) & " ORDER BY Id ASC"
+                                sqlQuery = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =1 ORDER BY Id ASC"
                             Case Else
-                                popiedades = "SELECT Id FROM " & asig & " WHERE Id_Tpreg = " & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =" & CStr(1) & " AND Cap = ? ORDER BY Id ASC"
+                                sqlQuery = "SELECT Id FROM " & asig & " WHERE Id_Tpreg = " & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =1 AND Cap = ? ORDER BY Id ASC"
                         End Select
 
                     End If
@@ -308,11 +308,11 @@ Public Class Frm_Estudiar
                 End If
 
                 Using dt As New DataTable
-                    Using da As New OleDb.OleDbDataAdapter(popiedades, ObtenerConexionPorAsignatura)
+                    Using da As New OleDb.OleDbDataAdapter(sqlQuery, ObtenerConexionPorAsignatura)
                         ' OLE DB binds "?" by position, so the name "@Cap" is ignored. The
                         ' parameter must be added only when the query has the placeholder, or Fill
                         ' fails on a parameter count mismatch.
-                        If popiedades.Contains("Cap = ?") Then
+                        If sqlQuery.Contains("Cap = ?") Then
                             da.SelectCommand.Parameters.AddWithValue("@Cap", subTema)
                         End If
                         da.Fill(dt)
@@ -341,7 +341,7 @@ Public Class Frm_Estudiar
             Dim stri_Body As String
             Dim stri_REF As String
             Dim jj As Integer
-            Dim FONT_SIZE_PREG As String = ""
+            Dim StrParrRef As String = ""
             ' The translation or reference pane uses one point less than the question, so a font
             ' size of 16 gives "15". Text that is not numeric throws here, the Catch below reports
             ' it, and the page is not rebuilt.
@@ -455,8 +455,8 @@ Public Class Frm_Estudiar
                     ' Blank lines are padded before line feeds become <br/>, so "a\n\nb" becomes
                     ' "a<br/>    <br/>b".
                     stri_REF = Prs_Datos.Item(10).ToString.Replace(vbLf & vbLf, vbLf & "    " & vbLf)
-                    FONT_SIZE_PREG = "<span style='white-space: pre; font-family: Segoe UI; font-size: " & TraRefSize & "px;'>" & stri_REF.Replace(vbLf, "<br/>") & "</span>"
-                    strB_RTrad.Append(Get_ImageFromDB(FONT_SIZE_PREG).ToString)
+                    StrParrRef = "<span style='white-space: pre; font-family: Segoe UI; font-size: " & TraRefSize & "px;'>" & stri_REF.Replace(vbLf, "<br/>") & "</span>"
+                    strB_RTrad.Append(Get_ImageFromDB(StrParrRef).ToString)
                     Btn_Reglam.Enabled = False
                 Else
                     Chk_Ref_Traduccion.Text = "Texto de Referencia"
@@ -468,8 +468,8 @@ Public Class Frm_Estudiar
                     ' With an empty paragraph id no reference text is built, and the second pane
                     ' shows an empty page.
                     If ID_PARR_REF.Length > 0 Then
-                        FONT_SIZE_PREG = "<pre><span style='font-family: Segoe UI; font-size: " & TraRefSize & "px;'>" & COD_REGLIBRO & " " & DETALLE_REGLIBRO & vbCrLf & Get_Ref_From_CodTitulo(ID_PARR_REF, GetFormatCodigoReglamento(COD_REGLIBRO)) & "</span></pre>"
-                        strB_RTrad.Append(Get_ImageFromDB(FONT_SIZE_PREG.ToString.Replace(vbLf, "<br>")).ToString)
+                        StrParrRef = "<pre><span style='font-family: Segoe UI; font-size: " & TraRefSize & "px;'>" & COD_REGLIBRO & " " & DETALLE_REGLIBRO & vbCrLf & Get_Ref_From_CodTitulo(ID_PARR_REF, GetFormatCodigoReglamento(COD_REGLIBRO)) & "</span></pre>"
+                        strB_RTrad.Append(Get_ImageFromDB(StrParrRef.Replace(vbLf, "<br>")).ToString)
                     End If
                 End If
                 ' Nivel 1 marks a question saved to the personal bank. nuevoNivelPreg is reset to
@@ -504,7 +504,7 @@ Public Class Frm_Estudiar
         Lb_numActual.Text = (NUMAct + 1).ToString("N0")
         Lb_Restantes.Text = (TOTALPreg - (NUMAct + 1)).ToString("N0")
         Txt_Ir_a.Text = CStr(NUMAct + 1)
-        ProgressBar1.Value = CInt(NUMAct + 1)
+        ProgressBar1.Value = NUMAct + 1
 
         ' strB_RTrad was cleared above, so a question with no reference or translation leaves the
         ' second pane empty.
@@ -516,19 +516,19 @@ Public Class Frm_Estudiar
     ''' three. "( )" becomes a wider blank, and «««path»»» becomes an image tag.
     ''' </summary>
     Private Sub Pregunta_Format(cadena As String)
-        Dim copyart As String
-        Dim joe As Integer
-        Dim found_article As Integer = 0
-        copyart = ""
+        Dim strRuta As String
+        Dim i As Integer
+        Dim imagen As Integer = 0
+        strRuta = ""
 
-        For joe = 1 To cadena.Length
+        For i = 1 To cadena.Length
             ' Mid is 1-based and returns a shorter string or "" past the end, so marker tests near
             ' the end of the text fail quietly instead of throwing.
-            If Mid(cadena, joe, 20) = "<p class='pregunta'>" Then
-                If Mid(cadena, joe, 23) <> "<p class='pregunta'>( )" And Mid(cadena, joe, 21) <> "<p class='pregunta'>1" And Mid(cadena, joe, 21) <> "<p class='pregunta'>2" And Mid(cadena, joe, 21) <> "<p class='pregunta'>3" And Mid(cadena, joe, 21) <> "<p class='pregunta'>4" And Mid(cadena, joe, 21) <> "<p class='pregunta'>5" And Mid(cadena, joe, 21) <> "<p class='pregunta'>6" And Mid(cadena, joe, 21) <> "<p class='pregunta'>7" And Mid(cadena, joe, 21) <> "<p class='pregunta'>8" And Mid(cadena, joe, 21) <> "<p class='pregunta'>9" Then
+            If Mid(cadena, i, 20) = "<p class='pregunta'>" Then
+                If Mid(cadena, i, 23) <> "<p class='pregunta'>( )" And Mid(cadena, i, 21) <> "<p class='pregunta'>1" And Mid(cadena, i, 21) <> "<p class='pregunta'>2" And Mid(cadena, i, 21) <> "<p class='pregunta'>3" And Mid(cadena, i, 21) <> "<p class='pregunta'>4" And Mid(cadena, i, 21) <> "<p class='pregunta'>5" And Mid(cadena, i, 21) <> "<p class='pregunta'>6" And Mid(cadena, i, 21) <> "<p class='pregunta'>7" And Mid(cadena, i, 21) <> "<p class='pregunta'>8" And Mid(cadena, i, 21) <> "<p class='pregunta'>9" Then
                     strBodyPrg.Append("<p class='pregunta'>&emsp;&emsp;")
                 Else
-                    If Mid(cadena, joe, 23) = "<p class='pregunta'>( )" Then
+                    If Mid(cadena, i, 23) = "<p class='pregunta'>( )" Then
                         strBodyPrg.Append("<p class='pregunta'>&nbsp;")
                     Else
                         strBodyPrg.Append("<p class='pregunta'>&nbsp;&nbsp;&nbsp;")
@@ -536,65 +536,65 @@ Public Class Frm_Estudiar
                 End If
                 ' Skips the 20-character tag. The character right after it is still handled in
                 ' this pass, before Next moves on.
-                joe = joe + 20
+                i = i + 20
             End If
 
-            Select Case Mid(cadena, joe, 3)
+            Select Case Mid(cadena, i, 3)
                 Case "«««"
-                    found_article = 1
+                    imagen = 1
                     ' The character right after the opening marker is collected into the path in
                     ' this same pass.
-                    joe = joe + 3
+                    i = i + 3
                 Case "»»»"
-                    found_article = 0
-                    joe = joe + 3
-                    strBodyPrg.Append(("<img src='file:///" & CARPETA_IMAGEN & "/" & copyart) + IMA_EXT + "'/>")
-                    copyart = ""
+                    imagen = 0
+                    i = i + 3
+                    strBodyPrg.Append(("<img src='file:///" & CARPETA_IMAGEN & "/" & strRuta) + IMA_EXT + "'/>")
+                    strRuta = ""
                 Case "( )"
                     strBodyPrg.Append("(&nbsp;&nbsp;&nbsp;)")
-                    joe = joe + 3
+                    i = i + 3
             End Select
 
-            If found_article = 1 Then
-                If Mid(cadena, joe, 1) = "\" Then
-                    copyart = copyart + "/"
+            If imagen = 1 Then
+                If Mid(cadena, i, 1) = "\" Then
+                    strRuta = strRuta + "/"
                 Else
-                    copyart = copyart + Mid(cadena, joe, 1)
+                    strRuta = strRuta + Mid(cadena, i, 1)
                 End If
             Else
-                strBodyPrg.Append(Mid(cadena, joe, 1))
+                strBodyPrg.Append(Mid(cadena, i, 1))
             End If
-        Next joe
+        Next i
     End Sub
     Private Function Get_ImageFromDB(cadena As String) As StringBuilder
-        Dim copyart As New StringBuilder
+        Dim resultado As New StringBuilder
         Dim index As Integer = 0
 
         While index < cadena.Length
             Dim start As Integer = cadena.IndexOf("«««", index)
             If start = -1 Then
-                copyart.Append(cadena.Substring(index))
+                resultado.Append(cadena.Substring(index))
                 Exit While
             End If
 
             If start > index Then
-                copyart.Append(cadena.Substring(index, start - index))
+                resultado.Append(cadena.Substring(index, start - index))
             End If
 
             Dim [end] As Integer = cadena.IndexOf("»»»", start + 3)
             ' An opening marker with no closing one is copied as plain text from that point to the
             ' end.
             If [end] = -1 Then
-                copyart.Append(cadena.Substring(start))
+                resultado.Append(cadena.Substring(start))
                 Exit While
             End If
 
             Dim imgPath As String = cadena.Substring(start + 3, [end] - start - 3).Replace("\", "/")
-            copyart.AppendFormat("<img src='file:///{0}/{1}{2}'/>", CARPETA_IMAGEN, imgPath, IMA_EXT)
+            resultado.AppendFormat("<img src='file:///{0}/{1}{2}'/>", CARPETA_IMAGEN, imgPath, IMA_EXT)
 
             index = [end] + 3
         End While
-        Return copyart
+        Return resultado
     End Function
     ''' <summary>
     ''' Columns are read by position: 3 and 5 always, 4 only when not empty, then 6. It returns ""
@@ -610,13 +610,11 @@ Public Class Frm_Estudiar
             If Prs_Datos.HasRows Then
                 Prs_Datos.Read()
 
-                Dim Capis As String = Prs_Datos.Item(3).ToString() & vbCrLf
+                referencia = Prs_Datos.Item(3).ToString() & vbCrLf
                 If Prs_Datos.Item(4).ToString.Length > 0 Then
-                    Capis = Capis & Prs_Datos.Item(4).ToString() & vbCrLf
+                    referencia = referencia & Prs_Datos.Item(4).ToString() & vbCrLf
                 End If
-                Capis = Capis & Prs_Datos.Item(5).ToString() & vbCrLf & Prs_Datos.Item(6).ToString()
-
-                referencia = Capis
+                referencia = referencia & Prs_Datos.Item(5).ToString() & vbCrLf & Prs_Datos.Item(6).ToString()
             End If
             Prs_Datos.Close()
 
@@ -770,13 +768,13 @@ Public Class Frm_Estudiar
     End Sub
     Private Sub CargarDGV_1(Reglamento As String)
         Try
-            Dim ppiedades As String = ""
+            Dim sqlQuery As String = ""
             Dim DtBio As New DataTable
             Dim DaBio As OleDb.OleDbDataAdapter
             ' Only rows with RB = 1 are listed.
-            ppiedades = "Select * FROM " & Reglamento & " WHERE RB=1 ORDER BY Id ASC"
+            sqlQuery = "Select * FROM " & Reglamento & " WHERE RB=1 ORDER BY Id ASC"
 
-            DaBio = New OleDb.OleDbDataAdapter(ppiedades, ObtenerConexionPorAsignatura)
+            DaBio = New OleDb.OleDbDataAdapter(sqlQuery, ObtenerConexionPorAsignatura)
             DaBio.Fill(DtBio)
             DGV_1.DataSource = DtBio
 
@@ -827,7 +825,7 @@ Public Class Frm_Estudiar
         RegText = RegText & "</span></pre>"
 
         strB_ModTab.Clear()
-        strB_ModTab.Append(Get_ImageFromDB(RegText.ToString.Replace(vbCrLf, "<br>")).ToString)
+        strB_ModTab.Append(Get_ImageFromDB(RegText.Replace(vbCrLf, "<br>")).ToString)
 
         WB_ModoTabla.DocumentText = HojaWeb(strB_ModTab.ToString)
     End Sub
@@ -858,37 +856,37 @@ Public Class Frm_Estudiar
         dgv.AutoGenerateColumns = False
 
         With dgv
-            Dim dgv_CID_PARR As DataGridViewColumn
+            Dim columna As DataGridViewColumn
 
-            dgv_CID_PARR = .Columns("Id")
-            dgv_CID_PARR.HeaderText = "N°"
-            dgv_CID_PARR.Visible = True
-            dgv_CID_PARR.Width = 30
+            columna = .Columns("Id")
+            columna.HeaderText = "N°"
+            columna.Visible = True
+            columna.Width = 30
 
 
-            dgv_CID_PARR = .Columns("Id_Parr")
-            dgv_CID_PARR.Visible = False
+            columna = .Columns("Id_Parr")
+            columna.Visible = False
 
-            dgv_CID_PARR = .Columns("RB")
-            dgv_CID_PARR.Visible = False
+            columna = .Columns("RB")
+            columna.Visible = False
 
-            dgv_CID_PARR = .Columns("Cap")
-            dgv_CID_PARR.HeaderText = "Capítulo"
-            dgv_CID_PARR.Width = 290
+            columna = .Columns("Cap")
+            columna.HeaderText = "Capítulo"
+            columna.Width = 290
 
-            dgv_CID_PARR = .Columns("Secc")
-            dgv_CID_PARR.HeaderText = "Sección"
-            dgv_CID_PARR.Width = 290
+            columna = .Columns("Secc")
+            columna.HeaderText = "Sección"
+            columna.Width = 290
 
-            dgv_CID_PARR = .Columns("Parr")
-            dgv_CID_PARR.HeaderText = "Párrafo"
-            dgv_CID_PARR.Width = 500
+            columna = .Columns("Parr")
+            columna.HeaderText = "Párrafo"
+            columna.Width = 500
 
-            dgv_CID_PARR = .Columns("Detalle")
-            dgv_CID_PARR.Visible = False
+            columna = .Columns("Detalle")
+            columna.Visible = False
 
-            dgv_CID_PARR = .Columns("Figura")
-            dgv_CID_PARR.Visible = False
+            columna = .Columns("Figura")
+            columna.Visible = False
         End With
     End Sub
     Private Sub LLenarBiblio_en_ModoLectura()
@@ -905,7 +903,7 @@ Public Class Frm_Estudiar
         REG_Text = REG_Text & "</span></pre>"
 
         strB_ModLec.Clear()
-        strB_ModLec.Append(Get_ImageFromDB(REG_Text.ToString.Replace(vbCrLf, "<br>")).ToString)
+        strB_ModLec.Append(Get_ImageFromDB(REG_Text.Replace(vbCrLf, "<br>")).ToString)
 
         WB_ModoLectura.DocumentText = HojaWeb(strB_ModLec.ToString)
     End Sub
@@ -926,7 +924,7 @@ Public Class Frm_Estudiar
         ' leaves the reading pane untouched.
         Dim strB_ModLec As New StringBuilder
         Dim WB_ModoLectura As String
-        Dim HomaWeb2 As String
+        Dim paginaHtml As String
 
         For cont = 0 To (DGV_1.Rows.Count - 1)
             REG_Text = REG_Text & "=====================================================================<br>" &
@@ -936,9 +934,9 @@ Public Class Frm_Estudiar
 
         Next
         REG_Text = REG_Text & "</span></pre>"
-        WB_ModoLectura = Get_ImageFromDB(REG_Text.ToString.Replace(vbCrLf, "<br>")).ToString
+        WB_ModoLectura = Get_ImageFromDB(REG_Text.Replace(vbCrLf, "<br>")).ToString
 
-        HomaWeb2 = HojaWeb(WB_ModoLectura)
+        paginaHtml = HojaWeb(WB_ModoLectura)
 
         Dim saveDialog As New SaveFileDialog()
         saveDialog.Filter = "Archivo HTML|*.html|Archivo HTM|*.htm"
@@ -961,7 +959,7 @@ Public Class Frm_Estudiar
 
         If saveDialog.ShowDialog() = DialogResult.OK Then
             Try
-                File.WriteAllText(saveDialog.FileName, HomaWeb2, System.Text.Encoding.UTF8)
+                File.WriteAllText(saveDialog.FileName, paginaHtml, System.Text.Encoding.UTF8)
                 MessageBox.Show($"Bibliografía guardada exitosamente.{vbCrLf}{vbCrLf}" &
                             $"Archivo: {saveDialog.FileName}",
                             "Éxito",
