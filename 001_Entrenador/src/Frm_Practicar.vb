@@ -9,7 +9,6 @@ Public Class Frm_Practicar
     Dim Data_con As New OleDb.OleDbConnection(CONSTRING + DATOS_BD_ES + JETOLE + PwdKey)
     Dim Data_conIR As New OleDb.OleDbConnection(CONSTRING + DATOS_BD_IR + JETOLE + PwdKey)
     Dim Data_com As New OleDb.OleDbCommand()
-    Dim Data_comg As New OleDb.OleDbCommand()
     ''' <summary>
     ''' Counts wrong attempts on the current question only. Siguiente turns a non-zero value into
     ''' one incorrect question and resets it to 0.
@@ -17,11 +16,7 @@ Public Class Frm_Practicar
     Dim intentos As Integer = 0
     Dim correctas As Integer = 0
     Dim incorrectas As Integer = 0
-    Dim hour As Integer
-    Dim min As Integer
-    Dim sec As Integer
     Dim respuesta As String
-    Dim STRRespCorrect As String
     Dim TestCompleto As Boolean = False
     Dim AsignaturaLLena As Boolean = False
     ''' <summary>
@@ -327,7 +322,7 @@ Public Class Frm_Practicar
                         If subTema = "" Then
                             Select Case temas
                                 Case "Todas"
-                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & ""
+                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida
                                 Case Else
                                     _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas
                             End Select
@@ -350,24 +345,24 @@ Public Class Frm_Practicar
                     Case "3"
                         Select Case temas
                             Case "Todas"
-                                _query = "SELECT Id FROM " & asig & " WHERE Nivel =" & 1 & ""
+                                _query = "SELECT Id FROM " & asig & " WHERE Nivel =1"
                             Case Else
-                                _query = "Select Id FROM " & asig & " WHERE Id_Libro =" & temas & " AND Nivel =" & 1 & ""
+                                _query = "Select Id FROM " & asig & " WHERE Id_Libro =" & temas & " AND Nivel =1"
                         End Select
                     Case Else
                         If subTema = "" Then
                             Select Case temas
                                 Case "Todas"
-                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Nivel =" & 1 & ""
+                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Nivel =1"
                                 Case Else
-                                    _query = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " AND Nivel =" & 1 & ""
+                                    _query = "Select Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro =" & temas & " AND Nivel =1"
                             End Select
                         Else
                             Select Case subTema
                                 Case "Todas"
-                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =" & 1 & ""
+                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg =" & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =1"
                                 Case Else
-                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg = " & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =" & 1 & " AND Cap = ?"
+                                    _query = "SELECT Id FROM " & asig & " WHERE Id_Tpreg = " & TPREG_elegida & " AND Id_Libro = " & temas & " AND Nivel =1 AND Cap = ?"
                                     _usaCap = True
 
                             End Select
@@ -556,7 +551,7 @@ Public Class Frm_Practicar
 
                     Lb_P_Tema.Text = COD_REGLIBRO & " " & DETALLE_REGLIBRO
                     StrParrRef = "<pre><span style='font-family: Segoe UI; font-size: " & nfontRef & "px;'>" & Lb_P_Tema.Text & vbCrLf & Get_Ref_From_CodTitulo(ID_PARR_REF, GetFormatCodigoReglamento(COD_REGLIBRO)) & "</span></pre>"
-                    strB_RTrad.Append(Get_ImageFromDB(StrParrRef.ToString.Replace(vbLf, "<br>")).ToString)
+                    strB_RTrad.Append(Get_ImageFromDB(StrParrRef.Replace(vbLf, "<br>")).ToString)
                 End If
                 Lb_P_Asignatura.Text = ASIGNATURA_eligida
                 Lb_P_Subtema.Text = SUBTEMA_elegido
@@ -646,7 +641,7 @@ Public Class Frm_Practicar
     End Sub
 
     Private Function Get_ImageFromDB(cadena As String) As StringBuilder
-        Dim resultado_regEx As New StringBuilder()
+        Dim resultado As New StringBuilder()
 
         Dim indice As Integer = 0
 
@@ -654,31 +649,31 @@ Public Class Frm_Practicar
             Dim inicio As Integer = cadena.IndexOf("«««", indice)
             If inicio = -1 Then
                 ' No hay más código de imagen, añadir el resto al StringBuilder y salir
-                resultado_regEx.Append(cadena.Substring(indice))
+                resultado.Append(cadena.Substring(indice))
                 Exit While
             End If
 
             ' Añadir el texto antes del primer identificador (si hay)
             If inicio > indice Then
-                resultado_regEx.Append(cadena.Substring(indice, inicio - indice))
+                resultado.Append(cadena.Substring(indice, inicio - indice))
             End If
 
             Dim fin As Integer = cadena.IndexOf("»»»", inicio + 3)
             If fin = -1 Then
                 ' Si no se encuentra el segundo identificador, añadir el resto del texto al StringBuilder y salir
-                resultado_regEx.Append(cadena.Substring(inicio))
+                resultado.Append(cadena.Substring(inicio))
                 Exit While
             End If
 
             Dim strRuta As String = cadena.Substring(inicio + 3, fin - inicio - 3).Replace("\", "/")
 
             ' Construir y añadir el código de imagen al StringBuilder
-            resultado_regEx.AppendFormat("<img src='file:///{0}/{1}{2}'/>", CARPETA_IMAGEN, strRuta, IMA_EXT)
+            resultado.AppendFormat("<img src='file:///{0}/{1}{2}'/>", CARPETA_IMAGEN, strRuta, IMA_EXT)
             indice = fin + 3
 
         End While
 
-        Return resultado_regEx
+        Return resultado
     End Function
 
     ''' <summary>
@@ -962,13 +957,13 @@ Public Class Frm_Practicar
             LSp.Text = 0
             If LMp.Text = 1 Then
                 If CheckMostrarAviso.Checked = True Then
-                    hour = MsgBox("Tiempo Mínimo de respuesta," & vbCrLf & "para que te alcance tiempo en terminar el examen ", MsgBoxStyle.OkOnly, "Tiempo Mínimo")
+                    MsgBox("Tiempo Mínimo de respuesta," & vbCrLf & "para que te alcance tiempo en terminar el examen ", MsgBoxStyle.OkOnly, "Tiempo Mínimo")
                 End If
             End If
 
             If LMp.Text = 2 Then
                 If CheckMostrarAviso.Checked = True Then
-                    hour = MsgBox("Demasiado Tiempo para una pregunta." & vbCrLf & "Asi te faltará tiempo para terminar el examen", MsgBoxStyle.OkOnly, "Tiempo expirado")
+                    MsgBox("Demasiado Tiempo para una pregunta." & vbCrLf & "Asi te faltará tiempo para terminar el examen", MsgBoxStyle.OkOnly, "Tiempo expirado")
                     LMp.Text = 0
                     LSp.Text = 0
                 End If
