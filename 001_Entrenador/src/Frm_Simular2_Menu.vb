@@ -88,9 +88,9 @@ Public Class Frm_Simular2_Menu
         ' accents included. Any other value throws before any query runs.
         Select Case ASIGNATURA_eligida
             Case "TÉCNICA", "ESPECIALIDAD"
-                Return Data_con     ' Conexión a BD01_Datos.mdb
+                Return Data_con     ' Conexión a DATOS_BD_ES
             Case "INGLÉS", "RRGG"
-                Return Data_conIR   ' Conexión a Bco_Color_Reg_Res_Sim.mdb
+                Return Data_conIR   ' Conexión a DATOS_BD_IR
             Case Else
                 Throw New ArgumentException($"Asignatura no soportada: {ASIGNATURA_eligida}", NameOf(ASIGNATURA_eligida))
         End Select
@@ -209,7 +209,7 @@ Public Class Frm_Simular2_Menu
     End Function
 
     Private Sub LLenaStrPregExam()
-        ' 1. Construir SQL dinámico
+        ' Construir SQL dinámico
         Dim sqlQuery As String = $"SELECT TOP {CANTpregEXAMEN} Id FROM Bco_{ASIGNATURA_eligida} "
 
         ' "3" skips the type filter, so questions of every Id_Tpreg qualify.
@@ -222,10 +222,10 @@ Public Class Frm_Simular2_Menu
         ' the order differs between runs.
         sqlQuery &= "ORDER BY RND(-TIMER()*Id)" ' Orden aleatorio
 
-        ' 2. Seleccionar conexión
+        ' Seleccionar conexión
         Dim conexion As OleDbConnection = ObtenerConexionPorAsignatura()
 
-        ' 3. Ejecutar consulta con manejo seguro de conexiones
+        ' Ejecutar consulta con manejo seguro de conexiones
         Using newConexion As New OleDbConnection(conexion.ConnectionString)
             ' A new connection built from the same string is opened and disposed here, so the
             ' shared form-level connections are never left open by this method.
@@ -241,13 +241,13 @@ Public Class Frm_Simular2_Menu
                     sqlDataAdapter.Fill(dt)
                 End Using
 
-                ' 4. Procesar resultados
+                ' Procesar resultados
                 LISTA_IDS_PREGUNTAS.Clear()
                 For Each row As DataRow In dt.Rows
                     LISTA_IDS_PREGUNTAS.Add(row("Id").ToString())
                 Next
 
-                ' 5. Actualizar variables globales
+                ' Actualizar variables globales
                 TOTALPreg = LISTA_IDS_PREGUNTAS.Count
             End Using
         End Using
@@ -255,25 +255,25 @@ Public Class Frm_Simular2_Menu
 
     Private Sub CreaBcoExamen()
         ' ABRIR CONEXIONES
-        Dim cnReadDB01 As New OleDbConnection(ObtenerConexionPorAsignatura.ConnectionString)
+        Dim cnReadBco As New OleDbConnection(ObtenerConexionPorAsignatura.ConnectionString)
         ' zExam always lives in the Data_conIR database, whatever the subject. Questions are read
         ' through the subject's own connection.
         Dim cnWrite_ZExam As New OleDbConnection(Data_conIR.ConnectionString)
-        Using cnReadDB01
+        Using cnReadBco
             Using cnWrite_ZExam
-                cnReadDB01.Open()
+                cnReadBco.Open()
                 cnWrite_ZExam.Open()
                 Try
                     ' LISTA_IDS_PREGUNTAS holds at most CANTpregEXAMEN Ids (SELECT TOP). A bank
                     ' with fewer questions gives a shorter exam.
                     For J As Integer = 1 To LISTA_IDS_PREGUNTAS.Count
-                        ' --- [1ro]Genera el vector de numeros aleatorios para cambiar el orden de las alternativas
+                        ' --- Genera el vector de numeros aleatorios para cambiar el orden de las alternativas
                         GenAlterRand(5)
-                        ' --- [1ro]Actualiza el ID de la pregunta en ID_PREG_Act_TABLA
+                        ' --- Actualiza el ID de la pregunta en ID_PREG_Act_TABLA
                         ID_PREG_Act_TABLA = CInt(LISTA_IDS_PREGUNTAS(J - 1))
-                        ' --- [1ro]Lee y actualiza las variables de Pregunta y Alternativas
+                        ' --- Lee y actualiza las variables de Pregunta y Alternativas
                         Dim CmdReadPreg As New OleDbCommand($"SELECT * FROM Bco_{ASIGNATURA_eligida} " &
-                                                             "WHERE Id = ?", cnReadDB01)
+                                                             "WHERE Id = ?", cnReadBco)
                         Using CmdReadPreg
                             CmdReadPreg.Parameters.AddWithValue("@id", ID_PREG_Act_TABLA)
                             Using dr As OleDb.OleDbDataReader = CmdReadPreg.ExecuteReader
@@ -317,7 +317,7 @@ Public Class Frm_Simular2_Menu
                                 End If
                             End Using
                         End Using
-                        ' --- [2do]Escribe los datos de la nueva pregunta en cnWrite_ZExam
+                        ' --- Escribe los datos de la nueva pregunta en cnWrite_ZExam
                         Dim sql As String = "INSERT INTO zExam" &
                                 " (Id_BookReg, Pregunta, AlternativaA, AlternativaB, AlternativaC, AlternativaD, AlternativaE, Respuesta, RespuestaUsuario, Marca, Puntaje, OBS)" &
                                 " VALUES (" & IdPreg & ",'" & SQLText(preg) & "','" & SQLText(opcA) & "','" & SQLText(opcB) & "','" & SQLText(opcC) & "','" & SQLText(opcD) & "','" & SQLText(opcE) & "','" & SQLText(resp) & "','" & SQLText(respUsu) & "','" & SQLText(marc) & "','" & SQLText(punt) & "','" & SQLText(obs) & "')"
@@ -328,7 +328,7 @@ Public Class Frm_Simular2_Menu
                         Lb_Msj_CreandoExamen.Text = "Creando el examen....... pregunta: " & J.ToString
                         Application.DoEvents()
 
-                    Next ' [3ro] Siguiente pregunta
+                    Next ' Siguiente pregunta
                 Catch ex As Exception
                     MsgBox($"Error en CreaBcoExamen: {ex.Message}", MsgBoxStyle.Critical)
                     Throw
@@ -497,11 +497,11 @@ Public Class Frm_Simular2_Menu
             ' Exportar a Word/texto y abrir aplicación predeterminada
             Lb_Msj_CreandoExamen.Text = "Exportando a Word......."
 
-            ' 1. Generar nombre de archivo común para todas las opciones
+            ' Generar nombre de archivo común para todas las opciones
             Dim nombreArchivo As String = $"Examen escrito - Bco_{ASIGNATURA_eligida}_{Date.Now:yyyyMMdd_HHmm}.txt"
             Dim rutaCompleta As String = System.IO.Path.Combine(CARPETA_REPORTE, nombreArchivo)
 
-            ' 2. Preparar contenido (incluyendo respuestas al final)
+            ' Preparar contenido (incluyendo respuestas al final)
             ExportarExamenConRespuestas(rutaCompleta)
 
             ' Finalizar
@@ -509,7 +509,7 @@ Public Class Frm_Simular2_Menu
             Lb_Msj_CreandoExamen.Visible = False
             Lb_ExamenEscrito.Visible = False
 
-            ' 3. Mostrar diálogo con 3 opciones
+            ' Mostrar diálogo con 3 opciones
             Dim mensaje As String = "✅ Examen creado exitosamente:" & vbCrLf & vbCrLf &
                                     $"📄 {nombreArchivo}" & vbCrLf & vbCrLf &
                                     "¿Qué desea hacer?" & vbCrLf & vbCrLf &
@@ -567,7 +567,7 @@ Public Class Frm_Simular2_Menu
         contenido.AppendLine(New String("_"c, 70))
         contenido.AppendLine()
 
-        ' 4. Generar contenido del examen y recopilar respuestas
+        ' Generar contenido del examen y recopilar respuestas
         Dim sqlQuery As String
         Dim contadorPregunta As Integer
         Using newConexion As New OleDbConnection(Data_conIR.ConnectionString)
@@ -606,7 +606,7 @@ Public Class Frm_Simular2_Menu
                 End Using
             End Using
         End Using
-        ' 5. Agregar hoja de respuestas al final
+        ' Agregar hoja de respuestas al final
         contenido.AppendLine()
         contenido.AppendLine(New String("="c, 65))
         contenido.AppendLine("HOJA DE RESPUESTAS CORRECTAS - USO DOCENTE (NO MOSTRAR A ESTUDIANTES)")
@@ -618,7 +618,7 @@ Public Class Frm_Simular2_Menu
             contenido.AppendLine(respuesta)
         Next
 
-        ' 6. Guardar archivo
+        ' Guardar archivo
         System.IO.File.WriteAllText(rutaArchivo, contenido.ToString(), System.Text.Encoding.Default)
     End Sub
 

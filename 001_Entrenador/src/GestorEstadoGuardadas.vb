@@ -10,7 +10,7 @@ Imports System.Runtime.Serialization
 Public NotInheritable Class GestorEstadoGuardadas
 
     ''' <summary>
-    ''' Estructura para la data contract del estado de las 120 guardadas globales.
+    ''' Estructura para la data contract del estado de las guardadas globales.
     ''' </summary>
     <DataContract>
     Private Class EstadoGuardadoGlobal
@@ -28,7 +28,7 @@ Public NotInheritable Class GestorEstadoGuardadas
     End Class
 
     ''' <summary>
-    ''' Exporta el estado de las 120 guardadas globales ("Bco_") a un archivo JSON.
+    ''' Exporta el estado de las guardadas globales ("Bco_") a un archivo JSON.
     ''' Busca por tablas que tienen un campo "Nivel" (1 = guardado).
     ''' </summary>
     Public Shared Function ExportarEstadoGuardadasGlobal(rutaArchivoBD As String, rutaArchivo As String, _
@@ -197,7 +197,6 @@ Public NotInheritable Class GestorEstadoGuardadas
 
     ''' <summary>
     ''' Obtiene los IDs de registros marcados con Nivel = 1
-    ''' 120 Bco_ son globales, no por personaje!
     ''' </summary>
     Private Shared Function ObtenerIdsGuardados(conn As OleDbConnection, tabla As String, _
     campo As String) As List(Of Integer)
@@ -233,7 +232,6 @@ Public NotInheritable Class GestorEstadoGuardadas
 
     ''' <summary>
     ''' Actualiza el campo "Nivel" a 1 en los registros por IDs específicos
-    ''' 120 Bco_ son globales, no por personaje!
     ''' </summary>
     Private Shared Function ActualizarNivelRegistros(conn As OleDbConnection, tabla As String, _
     campo As String, ids As List(Of Integer)) As Integer

@@ -6,16 +6,16 @@ Module ModGenAlfaRam
     ''' less leaves it empty without an error.
     ''' </summary>
     Public Sub GenRandomNum(ByVal Cant As Integer)
-        ' Paso 1: Limpia la lista existente
+        ' Limpia la lista existente
         LISTAposicionALEATORIA.Clear()
 
-        ' Paso 2: Crea la lista de números del 1 al Cant
+        ' Crea la lista de números del 1 al Cant
         Dim tempList As New List(Of Integer)
         For i As Integer = 1 To Cant
             tempList.Add(i)
         Next
 
-        ' Paso 3: Baraja la lista usando el algoritmo de Fisher-Yates con el generador global
+        ' Baraja la lista usando el algoritmo de Fisher-Yates con el generador global
         For i As Integer = tempList.Count - 1 To 0 Step -1
             ' j is drawn from 0..i inclusive, so each position can stay put. For example, Cant 4
             ' may give {3, 1, 4, 2}.
@@ -25,7 +25,7 @@ Module ModGenAlfaRam
             tempList(j) = temp
         Next
 
-        ' Paso 4: Asigna la lista barajada a la variable global
+        ' Asigna la lista barajada a la variable global
         LISTAposicionALEATORIA = tempList
 
         ' The shared generator is replaced after every shuffle with a seed from a new Guid, which
