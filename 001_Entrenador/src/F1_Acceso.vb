@@ -398,20 +398,20 @@ Public Class F1_Acceso
                 ' second to RRGG and the third to TECNICA_ESPECIALIDAD. With fewer than three, the
                 ' missing ones get "" and 0. With none, the previous values are kept.
                 ModVarGen.EXAMEN_1 = If(asignaturas.Count > 0, asignaturas(0).Asig, "")
-                ModVarGen.CANTpregEXAMEN_INGLES = If(asignaturas.Count > 0, asignaturas(0).cantpreg, 0)
+                ModVarGen.CANTpregEXAMEN_INGLES = If(asignaturas.Count > 0, asignaturas(0).CantPreg, 0)
                 ModVarGen.COEFICIENTE_INGLES = If(asignaturas.Count > 0, asignaturas(0).Coef, 0)
                 ' Dtll_Asig is overwritten by each subject, so only the last one assigned remains.
-                Dtll_Asig = If(asignaturas.Count > 0, asignaturas(0).detalle, "")
+                Dtll_Asig = If(asignaturas.Count > 0, asignaturas(0).Detalle, "")
 
                 ModVarGen.EXAMEN_2 = If(asignaturas.Count > 1, asignaturas(1).Asig, "")
-                ModVarGen.CANTpregEXAMEN_RRGG = If(asignaturas.Count > 1, asignaturas(1).cantpreg, 0)
+                ModVarGen.CANTpregEXAMEN_RRGG = If(asignaturas.Count > 1, asignaturas(1).CantPreg, 0)
                 ModVarGen.COEFICIENTE_RRGG = If(asignaturas.Count > 1, asignaturas(1).Coef, 0)
-                Dtll_Asig = If(asignaturas.Count > 1, asignaturas(1).detalle, "")
+                Dtll_Asig = If(asignaturas.Count > 1, asignaturas(1).Detalle, "")
 
                 ModVarGen.EXAMEN_3 = If(asignaturas.Count > 2, asignaturas(2).Asig, "")
-                ModVarGen.CANTpregEXAMEN_TECNICA_ESPECIALIDAD = If(asignaturas.Count > 2, asignaturas(2).cantpreg, 0)
+                ModVarGen.CANTpregEXAMEN_TECNICA_ESPECIALIDAD = If(asignaturas.Count > 2, asignaturas(2).CantPreg, 0)
                 ModVarGen.COEFICIENTE_TECNICA_ESPECIALIDAD = If(asignaturas.Count > 2, asignaturas(2).Coef, 0)
-                Dtll_Asig = If(asignaturas.Count > 2, asignaturas(2).detalle, "")
+                Dtll_Asig = If(asignaturas.Count > 2, asignaturas(2).Detalle, "")
             End If
         Else
             MsgBox("La base de datos no existe, verifique su conexion a Internet y vuelva a intentarlo")

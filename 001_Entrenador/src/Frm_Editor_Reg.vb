@@ -1,12 +1,11 @@
 Imports System.Data.OleDb
-Imports Microsoft
 
 ''' <summary>
 ''' Navigation treats ID_REG both as the position and as the Id key, from 1 up to Totalreg, the
 ''' table's row count.
 ''' </summary>
 Public Class Frm_Editor_Reg
-    Dim Data_conIR As New OleDbConnection(CONSTRING & DATOS_BD_ACTUAL & JETOLE & PwdKey)
+    Dim Data_conActual As New OleDbConnection(CONSTRING & DATOS_BD_ACTUAL & JETOLE & PwdKey)
     Dim Data_comR As New OleDbCommand
     Dim RB_estado As Integer
     Public PARR_UPDATE As Boolean
@@ -23,23 +22,23 @@ Public Class Frm_Editor_Reg
     End Sub
 
     Private Sub CuentaRegistros()
-        Data_conIR.Open()
+        Data_conActual.Open()
         Try
             Dim dataTable As DataTable = New DataTable()
-            myDa = New OleDbDataAdapter("Select * FROM " & TABLA_REF, Data_conIR)
+            myDa = New OleDbDataAdapter("Select * FROM " & TABLA_REF, Data_conActual)
             myDa.Fill(dataTable)
             Totalreg = dataTable.Rows.Count
             Lb_TotReg.Text = Totalreg.ToString & " Registros"
         Catch ex As Exception
             MsgBox(ex.Message & " CuentaRegistros")
         End Try
-        Data_conIR.Close()
+        Data_conActual.Close()
     End Sub
 
     Public Sub CargarDatos_Ref(id As String)
-        Data_conIR.Open()
+        Data_conActual.Open()
         Try
-            Data_comR = New OleDbCommand("Select * FROM " & TABLA_REF & " WHERE Id = ?", Data_conIR)
+            Data_comR = New OleDbCommand("Select * FROM " & TABLA_REF & " WHERE Id = ?", Data_conActual)
             Data_comR.Parameters.AddWithValue("@Id", CInt(id))
             Dim lee As OleDbDataReader
             lee = Data_comR.ExecuteReader
@@ -67,7 +66,7 @@ Public Class Frm_Editor_Reg
         Catch ex As Exception
             MsgBox(ex.Message & " CargarDatos_Ref")
         End Try
-        Data_conIR.Close()
+        Data_conActual.Close()
     End Sub
 
     Private Sub LimpiarDatos_RegRef()
@@ -94,7 +93,7 @@ Public Class Frm_Editor_Reg
     End Sub
 
     Private Sub ActualizaReferencia()
-        Data_conIR.Open()
+        Data_conActual.Open()
         Try
             ' OLE DB ignores the parameter names and binds by position, so the AddWithValue calls
             ' must stay in the same order as the ? placeholders.
@@ -105,7 +104,7 @@ Public Class Frm_Editor_Reg
                 " Secc=?," &
                 " Parr=?," &
                 " Detalle=? Where Id=?"
-            Dim comreg As New OleDbCommand(updateRegistro, Data_conIR)
+            Dim comreg As New OleDbCommand(updateRegistro, Data_conActual)
             comreg.Parameters.AddWithValue("@Id_Parr", Trim(Txt_Id_Parr.Text))
             comreg.Parameters.AddWithValue("@RB", RB_estado)
             comreg.Parameters.AddWithValue("@Cap", Trim(Txt_Cap.Text))
@@ -130,7 +129,7 @@ Public Class Frm_Editor_Reg
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        Data_conIR.Close()
+        Data_conActual.Close()
     End Sub
 
     Private Sub Btn_Grabar_Ref_Click(sender As Object, e As EventArgs) Handles Btn_Grabar_Ref.Click
