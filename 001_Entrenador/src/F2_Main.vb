@@ -9,8 +9,7 @@ Public Class F2_Main
 
         Lbl_Arquitectura.Text = "x64"
         Lbl_EntrenaVer.Text = "Versión " & Application.ProductVersion
-        Dim tipoExamen As String = TIPO_EXAM
-        Select Case tipoExamen
+        Select Case TIPO_EXAM
             Case "Asc"
                 Lbl_TipoExamYear.Text = "Ascenso 2026"
             Case "Act"
@@ -123,7 +122,7 @@ Public Class F2_Main
                     Pnl_CountDown.Size = New Size(320, 25)
                 End If
             End If
-        Catch EX As Exception
+        Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -116,11 +116,11 @@ Public Class Frm_Descarga
     End Sub
 
     Private Sub Client_ProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
-        Dim bytesIn As Double = Double.Parse(e.BytesReceived.ToString())
-        Dim totalBytes As Double = Double.Parse(e.TotalBytesToReceive.ToString())
+        Dim bytesIn As Double = e.BytesReceived
+        Dim totalBytes As Double = e.TotalBytesToReceive
         Dim percentage As Double = bytesIn / totalBytes * 100
         ' A server that sends no length gives a total of -1; the bar then waits for one.
-        If totalBytes > 0 Then ProgressBar1.Value = Integer.Parse(Math.Truncate(percentage).ToString())
+        If totalBytes > 0 Then ProgressBar1.Value = CInt(Math.Truncate(percentage))
         Lb_bytesIn.Text = String.Format("{0} MB's / {1} MB's", (e.BytesReceived / 1024D / 1024D).ToString("0.00"), (e.TotalBytesToReceive / 1024D / 1024D).ToString("0.00"))
         Lb_percentage.Text = e.ProgressPercentage.ToString() & "%"
     End Sub

@@ -1,12 +1,12 @@
 Public Class Frm_Dtva
     Private currentImageIndex As Integer = 0
-    ''' <summary>
-    ''' Must match the number of entries in images; both the wrap-around and the label depend on it.
-    ''' </summary>
-    Private totalImages As Integer = 5
 
     ' Array to store images
     Private images() As Image = {My.Resources.dtva1, My.Resources.dtva2, My.Resources.dtva3, My.Resources.dtva4, My.Resources.dtva5}
+    ''' <summary>
+    ''' Both the wrap-around and the label depend on it.
+    ''' </summary>
+    Private totalImages As Integer = images.Length
 
     Private Sub Frm_Dtva_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Show the first image when the form loads

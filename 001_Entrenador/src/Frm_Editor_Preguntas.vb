@@ -3,7 +3,6 @@ Imports System.Data.OleDb
 Public Class Frm_Editor_Preguntas
     Dim Data_conx As New OleDbConnection(CONSTRING & DATOS_BD_ES & JETOLE & PwdKey)
     Dim Data_conIRx As New OleDbConnection(CONSTRING & DATOS_BD_IR & JETOLE & PwdKey)
-    Dim Data_comx As New OleDbCommand
     Dim RespuestaCorrecta As String
     Dim nuevoNivelPreg As Integer
 
@@ -90,7 +89,7 @@ Public Class Frm_Editor_Preguntas
                         ' Setting Checked raises CheckedChanged only when the state changes, which
                         ' sets nuevoNivelPreg to 1 or 0. A stored value such as 2 leaves the box
                         ' unchecked and is kept as loaded.
-                        Chk_NivelPreg.Checked = If(nuevoNivelPreg = 1, True, False)
+                        Chk_NivelPreg.Checked = (nuevoNivelPreg = 1)
                         Chk_NivelPreg.Text = If(nuevoNivelPreg = 1, "Quitar pregunta guardada", "Guardar pregunta")
 
                         Txt_Titulo.Text = Read_Reg.Item(13).ToString

@@ -10,9 +10,8 @@ Module modConnection
         Try
             ' Ahora busco la fecha del próximo examen
             Using myCo3 As OleDbConnection = New OleDbConnection(ModVarGen.CONSTRING + ModVarGen.DATOS_BD_IR + ModVarGen.JETOLE + ModVarGen.PwdKey)
-                Dim mycm3 As OleDbCommand = New OleDbCommand
                 myCo3.Open()
-                mycm3 = New OleDbCommand("SELECT * FROM T_Examen_Datos WHERE " + "Id_Examen_Datos = " & 1 & "", myCo3)
+                Dim mycm3 As New OleDbCommand("SELECT * FROM T_Examen_Datos WHERE Id_Examen_Datos = 1", myCo3)
                 Dim dr3 As OleDbDataReader = mycm3.ExecuteReader()
                 If dr3.HasRows Then
                     dr3.Read()
@@ -101,9 +100,7 @@ Module modConnection
     End Function
 
     Public Function GetFormatCodigoReglamento(CodReg As String) As String
-        Dim CodFormatoReglamento As String
-        CodFormatoReglamento = Text.RegularExpressions.Regex.Replace(CodReg, "[.\- ]", "_")
-        Return CodFormatoReglamento
+        Return Text.RegularExpressions.Regex.Replace(CodReg, "[.\- ]", "_")
     End Function
 
     ''' <summary>
