@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 
 Public Class Frm_Editor_Preguntas
-    Dim Data_conx As New OleDbConnection(CONSTRING & DATOS_BD_ES & JETOLE & PwdKey)
-    Dim Data_conIRx As New OleDbConnection(CONSTRING & DATOS_BD_IR & JETOLE & PwdKey)
+    Dim Data_con As New OleDbConnection(CONSTRING & DATOS_BD_ES & JETOLE & PwdKey)
+    Dim Data_conIR As New OleDbConnection(CONSTRING & DATOS_BD_IR & JETOLE & PwdKey)
     Dim RespuestaCorrecta As String
     Dim nuevoNivelPreg As Integer
 
@@ -27,9 +27,9 @@ Public Class Frm_Editor_Preguntas
         'Cargar pregunta
         Select Case ASIGNATURA_eligida
             Case "TÉCNICA", "ESPECIALIDAD"
-                CargarPreguntas(LISTA_IDS_PREGUNTAS(NUMAct), Data_conx)
+                CargarPreguntas(LISTA_IDS_PREGUNTAS(NUMAct), Data_con)
             Case Else
-                CargarPreguntas(LISTA_IDS_PREGUNTAS(NUMAct), Data_conIRx)
+                CargarPreguntas(LISTA_IDS_PREGUNTAS(NUMAct), Data_conIR)
         End Select
     End Sub
 
@@ -143,9 +143,9 @@ Public Class Frm_Editor_Preguntas
         Select Case ASIGNATURA_eligida
             ' This must pick the same database as the Load handler.
             Case "TÉCNICA", "ESPECIALIDAD"
-                ActualizaPregunta(Data_conx)
+                ActualizaPregunta(Data_con)
             Case Else
-                ActualizaPregunta(Data_conIRx)
+                ActualizaPregunta(Data_conIR)
         End Select
         ' The form closes even when the update failed, after the error has been shown.
         Me.Close()
@@ -222,7 +222,7 @@ Public Class Frm_Editor_Preguntas
     Private Sub Btn_Cancelar_Click(sender As Object, e As EventArgs) Handles Btn_Cancelar.Click
         ' With ControlBox off, this button and Actualizar are the only ways out, and nothing is
         ' saved here. The connection that Load opened is closed.
-        Data_conx.Close() : Data_conIRx.Close()
+        Data_con.Close() : Data_conIR.Close()
         CerrarDialogo(Me)
     End Sub
 
