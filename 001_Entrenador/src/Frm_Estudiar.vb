@@ -473,7 +473,7 @@ Public Class Frm_Estudiar
                     End If
                 End If
                 ' Nivel 1 marks a question saved to the personal bank. nuevoNivelPreg is reset to
-                ' match, so ActualizaNivelPRegunta writes only after the toggle changes it. An empty
+                ' match, so ActualizaNivelPregunta writes only after the toggle changes it. An empty
                 ' Nivel reads as 0.
                 NIVELPREG = CInt(Val(Prs_Datos.Item(12).ToString))
                 nuevoNivelPreg = NIVELPREG
@@ -989,14 +989,14 @@ Public Class Frm_Estudiar
         Pic_NoGuardado.Visible = False
         Pic_Guardado.Visible = True
         nuevoNivelPreg = 1
-        ActualizaNivelPRegunta()
+        ActualizaNivelPregunta()
         Lb_Msj_Slidebutton.Text = "Guardada"
     End Sub
     Private Sub Pic_Guardado_Click(sender As Object, e As EventArgs) Handles Pic_Guardado.Click
         Pic_Guardado.Visible = False
         Pic_NoGuardado.Visible = True
         nuevoNivelPreg = 0
-        ActualizaNivelPRegunta()
+        ActualizaNivelPregunta()
         Lb_Msj_Slidebutton.Text = "No guardada"
     End Sub
     Private Sub BtnNext_Click(sender As Object, e As EventArgs) Handles BtnNext.Click
@@ -1047,7 +1047,7 @@ Public Class Frm_Estudiar
     ''' first.
     ''' </summary>
     Private Sub Btn_Ir_aPregunta_Click(sender As Object, e As EventArgs) Handles Btn_Ir_aPregunta.Click
-        Call ActualizaNivelPRegunta()
+        Call ActualizaNivelPregunta()
         If Txt_Ir_a.TextLength > 0 Then
             If IsNumeric(Txt_Ir_a.Text) AndAlso CDbl(Txt_Ir_a.Text) <= TOTALPreg AndAlso CDbl(Txt_Ir_a.Text) >= 1 Then
                 NUMAct = CInt(Txt_Ir_a.Text) - 1
@@ -1217,7 +1217,7 @@ Public Class Frm_Estudiar
     ''' Writes only when the toggle differs from the level read with the question, then refreshes
     ''' the personal counters. The change is stored at once, not on navigation.
     ''' </summary>
-    Private Sub ActualizaNivelPRegunta()
+    Private Sub ActualizaNivelPregunta()
         If nuevoNivelPreg <> NIVELPREG Then
             Try
                 Dim SQlCad As String = "UPDATE Bco_" & ASIGNATURA_eligida & " Set Nivel ='" & CStr(nuevoNivelPreg) & "' WHERE Id=" & CStr(ID_PREG_Act_TABLA)
