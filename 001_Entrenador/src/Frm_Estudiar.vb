@@ -605,18 +605,18 @@ Public Class Frm_Estudiar
         Try
             Data_com = New OleDbCommand("Select * from " & Tabla & " WHERE Id_Parr = ?", ObtenerConexionPorAsignatura)
             Data_com.Parameters.AddWithValue("@Id_Parr", idParr)
-            Dim Prs_Datos As OleDbDataReader = Data_com.ExecuteReader
+            Using Prs_Datos As OleDbDataReader = Data_com.ExecuteReader
 
-            If Prs_Datos.HasRows Then
-                Prs_Datos.Read()
+                If Prs_Datos.HasRows Then
+                    Prs_Datos.Read()
 
-                referencia = Prs_Datos.Item(3).ToString() & vbCrLf
-                If Prs_Datos.Item(4).ToString.Length > 0 Then
-                    referencia = referencia & Prs_Datos.Item(4).ToString() & vbCrLf
+                    referencia = Prs_Datos.Item(3).ToString() & vbCrLf
+                    If Prs_Datos.Item(4).ToString.Length > 0 Then
+                        referencia = referencia & Prs_Datos.Item(4).ToString() & vbCrLf
+                    End If
+                    referencia = referencia & Prs_Datos.Item(5).ToString() & vbCrLf & Prs_Datos.Item(6).ToString()
                 End If
-                referencia = referencia & Prs_Datos.Item(5).ToString() & vbCrLf & Prs_Datos.Item(6).ToString()
-            End If
-            Prs_Datos.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message + " Get_Ref_From_CodTitulo")

@@ -685,16 +685,16 @@ Public Class Frm_Practicar
         Try
             Data_com = New OleDb.OleDbCommand("Select * from " & Tabla & " WHERE Id_Parr = ?", ObtenerConexionPorAsignatura)
             Data_com.Parameters.AddWithValue("@Id_Parr", idParr)
-            Dim myReader As OleDb.OleDbDataReader = Data_com.ExecuteReader()
-            If myReader.HasRows Then
-                myReader.Read()
-                _ref = myReader(3).ToString & vbCrLf
-                If myReader(4).ToString.Length > 0 Then
-                    _ref &= myReader(4).ToString & vbCrLf
+            Using myReader As OleDb.OleDbDataReader = Data_com.ExecuteReader()
+                If myReader.HasRows Then
+                    myReader.Read()
+                    _ref = myReader(3).ToString & vbCrLf
+                    If myReader(4).ToString.Length > 0 Then
+                        _ref &= myReader(4).ToString & vbCrLf
+                    End If
+                    _ref &= myReader(5).ToString & vbCrLf & myReader(6).ToString
                 End If
-                _ref &= myReader(5).ToString & vbCrLf & myReader(6).ToString
-            End If
-            myReader.Close()
+            End Using
         Catch ex As Exception
             _ref = ""
         End Try
