@@ -3,10 +3,6 @@ Public Class Frm_Dtva
 
     ' Array to store images
     Private images() As Image = {My.Resources.dtva1, My.Resources.dtva2, My.Resources.dtva3, My.Resources.dtva4, My.Resources.dtva5}
-    ''' <summary>
-    ''' Both the wrap-around and the label depend on it.
-    ''' </summary>
-    Private totalImages As Integer = images.Length
 
     Private Sub Frm_Dtva_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Show the first image when the form loads
@@ -21,12 +17,12 @@ Public Class Frm_Dtva
 
     Private Sub UpdateIndicator()
         ' Update the indicator label
-        lblIndicator.Text = $"{currentImageIndex + 1} de {totalImages}"
+        lblIndicator.Text = $"{currentImageIndex + 1} de {images.Length}"
     End Sub
 
     Public Sub NextImage()
         ' Increment the image index
-        currentImageIndex = (currentImageIndex + 1) Mod totalImages
+        currentImageIndex = (currentImageIndex + 1) Mod images.Length
 
         ' Show the next image
         ShowCurrentImage()
@@ -34,7 +30,7 @@ Public Class Frm_Dtva
 
     Public Sub PreviousImage()
         ' Decrement the image index
-        currentImageIndex = (currentImageIndex - 1 + totalImages) Mod totalImages
+        currentImageIndex = (currentImageIndex - 1 + images.Length) Mod images.Length
 
         ' Show the previous image
         ShowCurrentImage()
